@@ -1102,7 +1102,7 @@ Module CommonFunctions
     Public Function StringFromBytes(bytes As Byte(), Optional startIndex As Integer = -1, Optional length As Integer = 16) As String
         bytes = CropArray(bytes, startIndex, length)
         Dim temp As String = String.Empty
-        Return DataFormatter.ConstructReadData(bytes, False, CommonDeclarations.InputType.STRING)
+        Return DataFormatter.ConstructReadData(bytes, False, CommonDeclarations.InputType.eString)
     End Function
 
     Public Function IntegerFromBytes(bytes As Byte(), type As CommonDeclarations.InputType, Optional startIndex As Integer = -1, Optional length As Integer = 2) As Integer
