@@ -242,7 +242,7 @@ Partial Public Class ConfigurationForm
                         ' here and the next address up in the second loop, so point 3 sits at 2018
                         ' and 2019.
                         Dim addressX As Integer = 2014 + ((i - 1) * 2)
-                        Dim datum As Single = aLinearisation.ResponsePoint(i)
+                        Dim datum As Single = aLinearisation.ApparentGasPoint(i)
                         WriteIModSingle(portname, mbadd, addressX, 2, datum, VerificationCode, writeAddresscount)
                     Else
                         ' An absent point is padded with 4 bytes, the size of one Single, so both
