@@ -3,7 +3,7 @@
 # Run it under an X server (xvfb-run -a bash tests/run.sh): the pages are real Windows Forms.
 set -u
 cd "$(dirname "$0")/.."
-dotnet build tests/RalvoTra.Tests/RalvoTra.Tests.vbproj -nologo -v q || exit 1
+dotnet build stubs/Instrument/Instrument.vbproj -nologo -v q && dotnet build tests/RalvoTra.Tests/RalvoTra.Tests.vbproj -nologo -v q || exit 1
 export MONO_IOMAP=all MONO_CONFIG="$(bash stubs/start.sh --config-only)"
 # The program keeps settings in the Mono registry under HOME and its database under /usr/share.
 export NUGET_PACKAGES="${NUGET_PACKAGES:-$HOME/.nuget/packages}" DOTNET_CLI_HOME="$HOME" HOME="$(mktemp -d)"
