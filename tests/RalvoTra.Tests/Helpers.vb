@@ -13,7 +13,7 @@ Public Class StandIn
     Public ReadOnly Property Port As String
 
     Public Sub New(Optional options As String = "")
-        Dim link = 60
+        Dim link = CInt(If(Environment.GetEnvironmentVariable("STANDIN_LINK_BASE"), "60"))
         Do While File.Exists("/dev/ttyUSB" & link) OrElse Directory.GetFiles("/dev", "ttyUSB" & link).Length > 0
             link += 1
         Loop
@@ -42,6 +42,20 @@ Public Class StandIn
 End Class
 
 Public Module Ui
+    ''' <summary>
+    ''' The program reads its prompt files and database beside its exe (Application.StartupPath), which
+    ''' under the test host is the host's folder: put them there, as the program's build does.
+    ''' </summary>
+    Public Sub PlaceRunTimeFiles()
+        For Each folder In {"Resources", "Database"}
+            Dim target = Path.Combine(Application.StartupPath, folder)
+            Directory.CreateDirectory(target)
+            For Each f In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, folder))
+                File.Copy(f, Path.Combine(target, Path.GetFileName(f)), True)
+            Next
+        Next
+    End Sub
+
     ''' <summary>Runs the message loop until the condition holds; False on time-out.</summary>
     Public Function PumpUntil(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
         If Not TypeOf SynchronizationContext.Current Is WindowsFormsSynchronizationContext Then
