@@ -150,7 +150,7 @@ Partial Public Class ConfigurationForm
 
   End Sub
 
-  Private Sub SetControls(theControls As Form.ControlCollection)
+  Private Sub SetControls(theControls As Control.ControlCollection)
 
     For Each thecontrol As Control In theControls
       thecontrol.ForeColor = RenrirenBlue()
