@@ -43,7 +43,7 @@ Public Class ConfigurationTests
             Assert.True(Find("Alarm1LevelValue").Visible)
             Assert.False(Find("GasChangePrompt").Visible)      ' a standard user
             Assert.NotEqual(Color.Yellow, Find("StartupInhibitLevelValue").BackColor)
-            CType(Find("StartupInhibitLevelValue"), NumericUpDown).Value = 2.5D
+            CType(Find("StartupInhibitLevelValue"), NumericUpDown).Value = 1
             Find("ConfigIDValue").Text = "Bay 4"
             Assert.Equal(Color.Yellow, Find("StartupInhibitLevelValue").BackColor)
             Assert.Equal(Color.Yellow, Find("ConfigIDValue").BackColor)
@@ -64,7 +64,7 @@ Public Class ConfigurationTests
         Using irmax As New StandIn("--address 3 --serial SI000103")
             SelectInstrument(irmax.Port, 3, "SI000103")
             OpenPage()
-            CType(Find("StartupInhibitLevelValue"), NumericUpDown).Value = 2.5D
+            CType(Find("StartupInhibitLevelValue"), NumericUpDown).Value = 1
             CType(Find("ModbusAddressValue"), NumericUpDown).Value = 9
             CType(Find("Alarm1LevelValue"), NumericUpDown).Value = 25
             Find("DisplayNameValue").Text = "Propane"
@@ -85,7 +85,7 @@ Public Class ConfigurationTests
             Assert.False(New ModbusClass().IsSomethingThere(irmax.Port, 3))
             SelectInstrument(irmax.Port, 9, "SI000103")
             OpenPage()
-            Assert.Equal({2.5D, 9D, 25D}, {"StartupInhibitLevelValue", "ModbusAddressValue", "Alarm1LevelValue"}.Select(AddressOf Number))
+            Assert.Equal({1D, 9D, 25D}, {"StartupInhibitLevelValue", "ModbusAddressValue", "Alarm1LevelValue"}.Select(AddressOf Number))
             Assert.Equal("Gas detector above the compresso", Find("ConfigIDValue").Text)
             Assert.Equal("Propane", Find("DisplayNameValue").Text)
         End Using
