@@ -472,6 +472,12 @@ Public Class Main
 
             ConfiguredPanel.Dock = DockStyle.None
             ConfiguredPanel.Enabled = False
+            ' Mono puts the designer position back in Bounds without moving the native window, which
+            ' would keep covering the pages: a nudge of Left moves it.
+            For Each aPanel As Panel In {OpeningScreen, ConfiguredPanel}
+                aPanel.Left += 1
+                aPanel.Left -= 1
+            Next
 
             MenuPanel.Dock = DockStyle.None
             MenuPanel.Enabled = False
