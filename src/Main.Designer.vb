@@ -126,7 +126,8 @@ Partial Class Main
         '
         'grpInfo
         '
-        Me.grpInfo.AutoSize = True
+        ' Not AutoSize: Mono's GroupBox then grows by its padding on every layout, and the bar with it.
+        Me.grpInfo.AutoSize = False
         Me.grpInfo.Controls.Add(Me.tlpDetails)
         Me.grpInfo.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grpInfo.Font = New System.Drawing.Font("Segoe UI", 8.0!)
