@@ -1367,7 +1367,7 @@ Public Class Main
     Private Function SelectItem(ByVal item As ListViewItem, ByVal thread As BackgroundWorker) As Boolean
         Dim found As Boolean = False
         Try
-            ThreadProgress(0, "ReadingDataComplete", thread)
+            ThreadProgress(ThreadPromptMessage, "ReadingDataComplete", thread)
             ' These SubItems indexes depend on the add order in ThreadProgress. Index 0 is the
             ' item text, 3 is PortName, 6 is VersionNumber and 7 is the probed address. The serial
             ' number comes from the trimmed item text.
@@ -1403,10 +1403,10 @@ Public Class Main
                 gZalrinexLayer.ReadCalibration(gPortName, gModbusAddress)
                 found = True
             Else
-                ThreadProgress(0, "ScanCompleteFailCheck", thread)
+                ThreadProgress(ThreadPromptMessage, "ScanCompleteFailCheck", thread)
             End If
         Catch ex As Exception
-            ThreadProgress(0, "ScanCompleteFailCheck", thread)
+            ThreadProgress(ThreadPromptMessage, "ScanCompleteFailCheck", thread)
         End Try
 
         Return found
