@@ -111,7 +111,7 @@ Public Class MainTests
                 Dim item = Listed(Scan(m, True, True, 300), far.Port)
                 Assert.NotNull(item)
                 Assert.Equal("7", item.SubItems(7).Text)
-                Assert.Equal(245, Ctl(m, "ProgressBar1").Max \ My.Computer.Ports.SerialPortNames.Count)
+                Assert.Equal(My.Computer.Ports.SerialPortNames.Count * 244 + 1, Ctl(m, "ProgressBar1").Max)
             Finally
                 m.Close()
             End Try
