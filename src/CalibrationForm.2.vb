@@ -25,6 +25,7 @@ Partial Public Class CalibrationForm
     ''' </summary>
     Public Sub New(Optional bLiveView As Boolean = False)
         InitializeComponent()
+        MoveWindowsWhenUndocked(Me)
         LiveViewMode = bLiveView
     End Sub
     ' LEL related

@@ -577,6 +577,26 @@ Module CommonFunctions
 
     End Function
 
+    ''' <summary>
+    ''' The pages hide a panel by clearing its Dock, which returns it to its designer place off
+    ''' screen. Mono puts that place in Bounds without moving the control's window, which would keep
+    ''' covering what is shown next, so every control under parent is nudged into place when undocked.
+    ''' </summary>
+    Public Sub MoveWindowsWhenUndocked(ByVal parent As Control)
+        For Each theControl As Control In parent.Controls
+            AddHandler theControl.DockChanged, AddressOf MoveUndockedWindow
+            MoveWindowsWhenUndocked(theControl)
+        Next
+    End Sub
+
+    Private Sub MoveUndockedWindow(ByVal sender As Object, ByVal e As EventArgs)
+        Dim theControl As Control = CType(sender, Control)
+        If theControl.Dock = DockStyle.None Then
+            theControl.Left += 1
+            theControl.Left -= 1
+        End If
+    End Sub
+
     Public Function RenrirenBlue() As Color
         Dim colour As Color = Nothing
 

@@ -26,6 +26,7 @@ Partial Public Class ConfigurationForm
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        MoveWindowsWhenUndocked(Me)
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -92,6 +92,7 @@ Public Class Main
 #End Region
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        MoveWindowsWhenUndocked(Me)
         Init()
     End Sub
 
@@ -386,7 +387,7 @@ Public Class Main
         Return True
     End Function
 
-    Private Function SetControls(ByVal theControls As System.Windows.Forms.Form.ControlCollection) As Boolean
+    Private Function SetControls(ByVal theControls As System.Windows.Forms.Control.ControlCollection) As Boolean
         For Each theControl As Control In theControls
             theControl.ForeColor = RenrirenBlue()
             If theControl.Controls.Count > 0 Then
@@ -472,12 +473,6 @@ Public Class Main
 
             ConfiguredPanel.Dock = DockStyle.None
             ConfiguredPanel.Enabled = False
-            ' Mono puts the designer position back in Bounds without moving the native window, which
-            ' would keep covering the pages: a nudge of Left moves it.
-            For Each aPanel As Panel In {OpeningScreen, ConfiguredPanel}
-                aPanel.Left += 1
-                aPanel.Left -= 1
-            Next
 
             MenuPanel.Dock = DockStyle.None
             MenuPanel.Enabled = False
