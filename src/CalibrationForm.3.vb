@@ -68,14 +68,15 @@ Partial Public Class CalibrationForm
 
                 Timer2.Interval = 5000
                 Timer2.Enabled = True
+                RaiseEvent ShowMessage(GetAPrompt("Complete"))
             Catch ex As Exception
+                RaiseEvent ShowMessage(ex.Message)
 
             Finally
 
                 ' The menu is re-enabled once setup ends, while Timer2 keeps polling in the
                 ' background.
                 RaiseEvent SetMenuState(True)
-                RaiseEvent ShowMessage(GetAPrompt("Complete"))
                 Me.Cursor = Cursors.Default
             End Try
         End If
@@ -413,12 +414,13 @@ Partial Public Class CalibrationForm
     Private Sub bgwTimer1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Try
 
-            gZalrinexLayer.ReadMeasuredValue(gPortName, gModbusAddress)
+            If Not gZalrinexLayer.ReadMeasuredValue(gPortName, gModbusAddress) Then Throw New IO.IOException(GetAPrompt("ScanCompleteFailCheck"))
             e.Result = gZalrinexLayer.Measuredvalue
 
         Catch ex As Exception
             Console.WriteLine(ex.Message)
             Console.WriteLine(ex.StackTrace)
+            Throw
         End Try
     End Sub
 
@@ -430,6 +432,10 @@ Partial Public Class CalibrationForm
 
         Try
             Timer1Thread = Nothing
+            If e.Error IsNot Nothing Then
+                RaiseEvent ShowMessage(e.Error.Message)
+                Exit Sub
+            End If
             Dim tempMeasuredValue As Single = Nothing
             Dim isIRMaxSensor As Boolean = False
 
@@ -455,8 +461,7 @@ Partial Public Class CalibrationForm
             ' X advances by one per completed read, not per second, so the window below always
             ' spans the last 20 reads.
             Dim X As Double = mLoopCounter
-            ' If the read failed, DoWork left Result as Nothing, and CSng turns that into 0, so
-            ' the point is plotted as a zero reading.
+            ' A failed read returns above, so only successful reads are plotted.
             Dim Y As Double = CSng(GetFormatValue(CSng(e.Result), 2))
 
             RenrirenChart.Series(0).Points.AddXY(X, Y)
@@ -489,6 +494,9 @@ Partial Public Class CalibrationForm
 
             'setting the maker type will only display the latest reading 
 
+            If NumberOfPoints > 1 Then
+                RenrirenChart.Series.First.Points(NumberOfPoints - 2).MarkerStyle = MarkerStyle.None
+            End If
             RenrirenChart.Series.First.Points(NumberOfPoints - 1).MarkerStyle = MarkerStyle.Circle
             ' The title shows the newest reading to two decimals in the current culture, followed
             ' by the units and gas name.

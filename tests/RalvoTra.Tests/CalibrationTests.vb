@@ -27,6 +27,12 @@ Public Class CalibrationTests
             Assert.Equal("%LEL", page.RenrirenChart.ChartAreas(0).AxisY.Title.Trim())
             Assert.Equal("Obscuration level: 12", page.ObscurationPrompt.Text)
             Assert.Equal(1, New ZalrinexHost().GetInHibitState(instrument.Port, 1))
+            ' With the instrument gone, each poll reports it and plots nothing.
+            instrument.Dispose()
+            Assert.True(PumpUntil(Function() mMessages.Contains(GetAPrompt("ScanCompleteFailCheck")), 10))
+            Dim plotted = points.Count
+            PumpUntil(Function() False, 3)
+            Assert.Equal(plotted, points.Count)
         End Using
     End Sub
 
