@@ -81,10 +81,10 @@ Partial Public Class CalibrationForm
             'Write to detector message
             If InHibitState.Checked Then
                 ' Checked writes 2, which CheckZalrinexAoutState reports as inhibit; unchecked here
-                ' writes 0, while CheckBox1 writes 1.
+                ' writes 1, as CheckBox1 does.
                 gZalrinexLayer.SetInHibitState(gPortName, gModbusAddress, 2)
             Else
-                gZalrinexLayer.SetInHibitState(gPortName, gModbusAddress, 0)
+                gZalrinexLayer.SetInHibitState(gPortName, gModbusAddress, 1)
             End If
         Catch ex As Exception
 
@@ -123,7 +123,7 @@ Partial Public Class CalibrationForm
             End If
 
         Catch ex As Exception
-
+            RaiseEvent ShowMessage(ex.Message)
 
         Finally
             Me.Cursor = Cursors.Default
@@ -152,7 +152,7 @@ Partial Public Class CalibrationForm
                 gZalrinexLayer.SetManualOutputLevel(gPortName, gModbusAddress, SpanLevel)
                 gZalrinexLayer.ReadAnalogueValues(gPortName, gModbusAddress)
                 ' Reset to 0 so the user must enter the measured loop value; if it is left at 0,
-                ' the division below throws and the catch drops the adjustment.
+                ' the division below throws and the catch reports the error.
                 SpanMeasuredLoop.Value = 0
                 SpanWizardTwo.Dock = System.Windows.Forms.DockStyle.Top
                 SpanWizardTwo.Enabled = True
@@ -179,7 +179,7 @@ Partial Public Class CalibrationForm
 
 
         Catch ex As Exception
-
+            RaiseEvent ShowMessage(ex.Message)
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -280,6 +280,7 @@ Partial Public Class CalibrationForm
                     RaiseEvent ShowMessage(GetAPrompt("StartingZero"))
                     ZeroProgress.Visible = True
                     NextZero.Enabled = False
+                    CancelZero.Enabled = False
                     Me.Refresh()
                     gZalrinexLayer.SetPrivateInterface(gPortName, gModbusAddress, 2)
                     If isProduction Then
@@ -300,8 +301,9 @@ Partial Public Class CalibrationForm
                             End If
                             Thread.Sleep(500)
                             ZeroProgress.Value = ZeroProgress.Max - TimeLeft
-                            ' Keeps the form painting during the 500 ms polling loop; NextZero was
-                            ' disabled above so this pump cannot start a second zero.
+                            ' Keeps the form painting during the 500 ms polling loop; NextZero and
+                            ' CancelZero were disabled above so this pump cannot start a second
+                            ' zero or close the wizard.
                             Application.DoEvents()
                         Loop While RtnVal = 1 'busy/ or done 
 
@@ -328,6 +330,7 @@ Partial Public Class CalibrationForm
                     End If
                     ZeroResult = GetZeroResult(RtnVal)
                     ZeroProgress.Visible = False
+                    CancelZero.Enabled = True
                     ' Pass is detected by comparing prompt text, so it relies on GetAPrompt
                     ' returning the same string as GetZeroResult used.
                     If ZeroResult = GetAPrompt("PassedZero") Then
@@ -363,6 +366,12 @@ Partial Public Class CalibrationForm
         Catch ex As Exception
             FinishPrompt.Visible = True
             NextZero.Enabled = True
+            CancelZero.Enabled = True
+            RaiseEvent ShowMessage(GetAPrompt("FailedZero") & " " & ex.Message)
+            Try
+                gZalrinexLayer.SetPrivateInterface(gPortName, gModbusAddress, 0)
+            Catch
+            End Try
 
         Finally
             ' Runs on every click, including step 1 and the cancel step, so the output is always
