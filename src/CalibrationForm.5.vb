@@ -6,10 +6,12 @@ Partial Public Class CalibrationForm
     Public Delegate Sub ShowMessageEventHandler(ByVal aMessage As String)
     Public Delegate Sub SetMenuStateEventHandler(ByVal SetMenuOn As Boolean)
 
+    Private mRevertingInhibit As Boolean = False
+
 
     ''' <summary>
-    ''' Each click moves the wizard forward one screen. This method only ever increments
-    ''' CalScreenPosition, so the steps run in order 1 to 6, and any value past 6 matches no case.
+    ''' Each click moves the wizard forward one screen. A step that fails moves CalScreenPosition
+    ''' back so it runs again; otherwise the steps run in order 1 to 6, and any value past 6 matches no case.
     ''' </summary>
     Private Sub NextCalPrompt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NextCalPrompt.Click
         Dim LastCalibrated As UInt32 = 0
@@ -145,23 +147,44 @@ Partial Public Class CalibrationForm
                     CancelCalPrompt_Click(sender, e)
             End Select
         Catch ex As Exception
-            ' The position stays advanced after an error, so the next click moves on to the
-            ' following step rather than repeating this one. The Finally block still runs.
+            ' The position steps back after an error, so the next click repeats this step
+            ' rather than moving on. The Finally block still runs.
+            If CalScreenPosition = 5 Then
+                Try
+                    gZalrinexLayer.SetPrivateInterface(gPortName, gModbusAddress, 0)
+                Catch
+                End Try
+                CalProgress.Visible = False
+            End If
+            CalScreenPosition -= 1
+            NextCalPrompt.Enabled = True
             NextCalPrompt.Visible = True
+            RaiseEvent ShowMessage(ex.Message)
         Finally
             Timer4.Enabled = False
-            ' Every step ends by sending inhibit state 1, whether it succeeded or failed. That is
-            ' the same value InHibitState sends when unchecked.
-            gZalrinexLayer.SetInHibitState(gPortName, gModbusAddress, 1)
+            ' Every step ends by sending the inhibit state the checkbox shows, whether it succeeded
+            ' or failed: 2 when checked and 1 when unchecked, the same values InHibitState sends.
+            ' Finish leaves the wizard, so it keeps the 1 that CancelCalPrompt_Click sent.
+            Try
+                If InHibitState.Checked And CalScreenPosition < 6 Then
+                    gZalrinexLayer.SetInHibitState(gPortName, gModbusAddress, 2)
+                Else
+                    gZalrinexLayer.SetInHibitState(gPortName, gModbusAddress, 1)
+                End If
+            Catch ex As Exception
+                RaiseEvent ShowMessage(ex.Message)
+            End Try
             RaiseEvent SetMenuState(True)
             Me.Cursor = Cursors.Default
         End Try
     End Sub
 
     ''' <summary>
-    ''' Checked sends inhibit state 2 and unchecked sends 1. Any communication error is swallowed.
+    ''' Checked sends inhibit state 2 and unchecked sends 1. On a communication error the box is
+    ''' set back and the error is shown.
     ''' </summary>
     Private Sub InHibitState_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles InHibitState.CheckedChanged
+        If mRevertingInhibit Then Exit Sub
         Try
 
             If InHibitState.CheckState = CheckState.Checked Then
@@ -171,7 +194,10 @@ Partial Public Class CalibrationForm
             End If
 
         Catch ex As Exception
-
+            mRevertingInhibit = True
+            InHibitState.Checked = Not InHibitState.Checked
+            mRevertingInhibit = False
+            RaiseEvent ShowMessage(ex.Message)
         End Try
     End Sub
 

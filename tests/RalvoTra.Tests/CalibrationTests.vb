@@ -126,8 +126,11 @@ Public Class CalibrationTests
             Click(page.NextCalPrompt)
             Assert.Equal(DockStyle.Fill, page.CalWizard2.Dock)
             page.CalibrationLevelValue.Value = 60
+            ' A checked inhibit (2) lasts through the wizard's steps until Finish.
+            page.InHibitState.Checked = True
             Click(page.NextCalPrompt)
             Assert.Equal(DockStyle.Fill, page.calWizard3.Dock)
+            Assert.Equal(2, New ZalrinexHost().GetInHibitState(instrument.Port, 1))
             ' Gas settling takes 45 readings 2 s apart: the same readings, closer together.
             Dim reading = ""
             Dim faster As New Timer With {.Interval = 100}
@@ -148,6 +151,7 @@ Public Class CalibrationTests
             Assert.Equal(Environment.UserName, StringFromBytes(Read(instrument.Port, 1503, 8), 0, 16).Trim())
             Click(page.NextCalPrompt)
             Assert.Equal(DockStyle.Fill, page.LiveViewPanel.Dock)
+            Assert.Equal(1, New ZalrinexHost().GetInHibitState(instrument.Port, 1))
         End Using
     End Sub
 
