@@ -62,15 +62,20 @@ Module CommonFunctions
             If My.Computer.FileSystem.FileExists(strFileName) = True Then
                 Dim objFile As IO.StreamReader
                 objFile = My.Computer.FileSystem.OpenTextFileReader(strFileName)
-                Do
+                Try
+                    Do
 
-                    strData = objFile.ReadLine()
-                    result = GetLine(strData, PromptName)
-                    dictPrompts.Add(PromptName, result(2))
-                    bFoundSomething = True
-                Loop While Not objFile.EndOfStream
-                objFile.Close()
-                objFile.Dispose()
+                        strData = objFile.ReadLine()
+                        result = GetLine(strData, PromptName)
+                        If result(0) IsNot Nothing Then
+                            dictPrompts.Add(PromptName, result(2))
+                        End If
+                        bFoundSomething = True
+                    Loop While Not objFile.EndOfStream
+                Finally
+                    objFile.Close()
+                    objFile.Dispose()
+                End Try
 
             End If
             If bDefault = True Then
