@@ -396,8 +396,8 @@ Partial Public Class ConfigurationForm
     End If
 
     a = CheckForNan(gZalrinexLayer.ModbusAddress, 0)
-    ' A stored address outside 1 to 245 is shown as 1.
-    If a >= 1 And a <= 245 Then
+    ' A stored address outside 1 to 247 is shown as 1.
+    If a >= 1 And a <= 247 Then
       ModbusAddressValue.Value = a
     Else
       ModbusAddressValue.Value = 1

@@ -60,6 +60,15 @@ Public Class ConfigurationTests
     End Sub
 
     <Fact>
+    Public Sub PageShowsTheHighestModbusAddress()
+        Using irmax As New StandIn("--address 247 --serial SI000147")
+            SelectInstrument(irmax.Port, 247, "SI000147")
+            OpenPage()
+            Assert.Equal(247D, Number("ModbusAddressValue"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesTheSettingsAfterConfirmationAndTakesTheNewAddress()
         Using irmax As New StandIn("--address 3 --serial SI000103")
             SelectInstrument(irmax.Port, 3, "SI000103")
