@@ -292,11 +292,12 @@ Partial Public Class ConfigurationForm
 
         If success = True Then
             tries = 0
-            ' This loop has no attempt limit. It returns only once the module answers with text
-            ' that is neither "Error" nor blank.
+            ' The reply is read at most twice, matching the send attempts above. It stops early
+            ' once the module answers with text that is neither "Error" nor blank.
             Do
                 zalrinexResponse = gZalrinexLayer.GetAPTCString(portname, mbadd)
-            Loop While zalrinexResponse = "Error" Or Len(Trim$(LTrim$(zalrinexResponse))) = 0
+                tries += 1
+            Loop While ((tries < 2) And (zalrinexResponse = "Error" Or Len(Trim$(LTrim$(zalrinexResponse))) = 0))
         End If
         Return zalrinexResponse
     End Function
