@@ -279,7 +279,7 @@ Friend Class DataFormatter
 
 
         Try
-            If variantBytes Is Nothing Or Not hexRequired Or Not isRead Or fullString = Nothing Then
+            If variantBytes Is Nothing Then
                 Throw New ArgumentNullException
             End If
 
@@ -302,7 +302,7 @@ Friend Class DataFormatter
 
             fullString = Trim(LTrim(returnString))
             If isRead Then
-                Dim returnCode As Integer = CInt(Mid(returnString, 7, 2))
+                Dim returnCode As Integer = CInt(HexToDecimal(Mid(returnString, 7, 2)))
                 ' In "HH HH ..." each byte takes three characters, so starting at character 12 and
                 ' trimming drops the first four bytes.
                 returnString = Mid(returnString, 12)
