@@ -13,6 +13,7 @@ Public Class DataProvider
     ''' </summary>
     Public Function ConnectLocal(ByVal ConnectionString As String) As Boolean
         Try
+            If ModuleConnection IsNot Nothing AndAlso (ModuleConnection.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then ModuleConnection.Close()
             ModuleConnection = New ADODB.Connection
             'connection settings
             ModuleConnection.ConnectionString = ConnectionString
@@ -26,6 +27,7 @@ Public Class DataProvider
     Public Function ConnectSQL(ByVal strServer As String, ByVal strCatalog As String, ByVal strUserName As String, ByVal strUserAlias As String) As Boolean
         Dim bReturnValue As Boolean = False
         Try
+            If ModuleConnection IsNot Nothing AndAlso (ModuleConnection.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then ModuleConnection.Close()
             ModuleConnection = New ADODB.Connection
             ModuleConnection.ConnectionTimeout = 25
             ' Connecting may wait up to 25 seconds, and each command may run for up to 180
@@ -117,6 +119,7 @@ Public Class DataProvider
             Return False
         Finally
             ' The recordset is never handed back, so any rows the statement returns are discarded.
+            If LocalRecordSet IsNot Nothing AndAlso (LocalRecordSet.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then LocalRecordSet.Close()
             LocalRecordSet = Nothing
         End Try
     End Function

@@ -20,6 +20,11 @@ Public Enum LockTypeEnum
     adLockOptimistic = 3
 End Enum
 
+Public Enum ObjectStateEnum
+    adStateClosed = 0
+    adStateOpen = 1
+End Enum
+
 ''' <summary>
 ''' A named value: an item of Recordset.Fields, and also of Connection.Properties.
 ''' </summary>
@@ -64,6 +69,13 @@ Public Class Connection
     Public Sub Close()
         Database.Close()
     End Sub
+
+    Public ReadOnly Property State As Integer
+        Get
+            If Database IsNot Nothing AndAlso Database.State = ConnectionState.Open Then Return ObjectStateEnum.adStateOpen
+            Return ObjectStateEnum.adStateClosed
+        End Get
+    End Property
 End Class
 
 Public Class Command
@@ -77,6 +89,14 @@ Public Class Recordset
     Public Property CursorLocation As CursorLocationEnum
     Private mRows As New DataTable
     Private mPosition As Integer
+
+    ''' <summary>Open only while it holds the result of a statement that returns rows.</summary>
+    Public ReadOnly Property State As Integer
+
+    Public Sub Close()
+        _State = ObjectStateEnum.adStateClosed
+        mRows = New DataTable
+    End Sub
 
     Public Sub Open(ByVal Source As Command)
         Open(Source.CommandText, Source.ActiveConnection, CursorType, LockType, 1)
@@ -111,6 +131,7 @@ Public Class Recordset
                     reader.GetValues(values)
                     mRows.Rows.Add(values)
                 End While
+                If names.Count > 0 Then _State = ObjectStateEnum.adStateOpen
             End Using
         End Using
         mPosition = 0
