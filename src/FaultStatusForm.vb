@@ -4,6 +4,7 @@
 Public Class FaultStatusForm
     Public Event ShowMessage(ByVal aMessage As String)
     Public Event SetMenuState(ByVal SetMenuOn As Boolean)
+    Private mReadBusy As Boolean = False
     Private Sub FaultStatusForm_FormClosing(ByVal sender As Object, _
                                         ByVal e As System.Windows.Forms.FormClosingEventArgs) _
                                         Handles Me.FormClosing
@@ -289,30 +290,40 @@ Public Class FaultStatusForm
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            ' A new worker is created on every tick; nothing stops a second read from starting
-            ' while a slower one is still running.
+            ' A new worker is created on every tick; a tick is skipped while an earlier read is
+            ' still running.
+            If mReadBusy Then Return
             Dim aTimerThread As New System.ComponentModel.BackgroundWorker()
             AddHandler aTimerThread.DoWork, AddressOf bgwTimer1_DoWork
             AddHandler aTimerThread.RunWorkerCompleted, AddressOf bgwTimer1_RunWorkerCompleted
+            mReadBusy = True
             aTimerThread.RunWorkerAsync()
         Catch ex As Exception
+            mReadBusy = False
             Console.WriteLine(ex.StackTrace)
         End Try
     End Sub
 
     Private Sub bgwTimer1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         Try
-            ' Runs off the UI thread. Failures are swallowed, so the completion handler still
-            ' redraws from whatever the layer then holds.
-            gZalrinexLayer.ReadStatusBits(gPortName, gModbusAddress)
+            ' Runs off the UI thread. Failures are passed on to the completion handler in
+            ' e.Error.
+            If Not gZalrinexLayer.ReadStatusBits(gPortName, gModbusAddress) Then Throw New IO.IOException(GetAPrompt("ScanCompleteFailCheck"))
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
     Private Sub bgwTimer1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        mReadBusy = False
         Try
             ' RunWorkerCompleted is raised on the UI thread that started the worker, so the list
             ' can be updated here.
+            If e.Error IsNot Nothing Then
+                FaultList.Items.Clear()
+                FaultList.Items.Add(e.Error.Message)
+                Return
+            End If
             Updatestatus()
         Catch ex As Exception
         End Try

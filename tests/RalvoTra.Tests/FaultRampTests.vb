@@ -32,6 +32,8 @@ Public Class FaultRampTests
                 Assert.True(PumpUntil(Function() Faults(page).Length = 3, 10))
                 Assert.Equal({"No iModule fitted.", "iModule maximum temperature exceeded.", "Signal flat-lined."}, Faults(page))
             End Using
+            ' With the instrument gone, the list says so instead of keeping the last faults.
+            Assert.True(PumpUntil(Function() Faults(page).SequenceEqual({GetAPrompt("ScanCompleteFailCheck")}), 10))
             page.Close()
         End Using
     End Sub
