@@ -38,11 +38,12 @@ Public Class RampSignalForm
 
     Public Sub ExitManual()
         Try
-            ' Leaving manual mode sets the inhibit state again. Errors are swallowed so the caller
-            ' always continues.
+            ' Leaving manual mode sets the inhibit state again. Errors are reported through
+            ' ShowMessage and the caller continues.
             gZalrinexLayer.SetInHibitState(gPortName, gModbusAddress, 1)
         Catch ex As Exception
-            ' Do nothing for the moment, not likely to become a problem
+            ' Report that the inhibit state could not be restored
+            RaiseEvent ShowMessage(GetAPrompt("Error"))
         End Try
     End Sub
 End Class
