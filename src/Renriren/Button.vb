@@ -255,16 +255,18 @@ Public Class Button
 
                 e.Graphics.FillRectangle(lowerRegionBrush, upperRegionRect)
             End Using
-            e.Graphics.DrawLine(New Pen(_ColorTable.BorderTop), 1, 1, Me.Width - 2, 1)
-            e.Graphics.DrawLine(New Pen(_ColorTable.BorderBottom), 1, Me.Height - 2, Me.Width - 2, Me.Height - 2)
-            e.Graphics.DrawLine(New Pen(_ColorTable.BorderLeft), 1, 1, 1, Me.Height - 2)
-            e.Graphics.DrawLine(New Pen(_ColorTable.BorderRight), Me.Width - 2, 1, Me.Width - 2, Me.Height - 3)
+            Using pTop As New Pen(_ColorTable.BorderTop), pBottom As New Pen(_ColorTable.BorderBottom), pLeft As New Pen(_ColorTable.BorderLeft), pRight As New Pen(_ColorTable.BorderRight)
+                e.Graphics.DrawLine(pTop, 1, 1, Me.Width - 2, 1)
+                e.Graphics.DrawLine(pBottom, 1, Me.Height - 2, Me.Width - 2, Me.Height - 2)
+                e.Graphics.DrawLine(pLeft, 1, 1, 1, Me.Height - 2)
+                e.Graphics.DrawLine(pRight, Me.Width - 2, 1, Me.Width - 2, Me.Height - 3)
+            End Using
             ' Adjustments
             If (_MenuStyle = False) And (_ColorTable.State <> RalvoTra.Renriren.IGlassColor.States.Pressed) Then
                 ' Dialog buttons get a one-pixel silver edge on the right and bottom. It is left
                 ' out while the button is pressed.
-                e.Graphics.DrawLine(New Pen(Brushes.Silver), 2, Me.Height - 1, Me.Width - 1, Me.Height - 1)
-                e.Graphics.DrawLine(New Pen(Brushes.Silver), Me.Width - 1, 2, Me.Width - 1, Me.Height - 1)
+                e.Graphics.DrawLine(Pens.Silver, 2, Me.Height - 1, Me.Width - 1, Me.Height - 1)
+                e.Graphics.DrawLine(Pens.Silver, Me.Width - 1, 2, Me.Width - 1, Me.Height - 1)
             End If
 
             e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
@@ -303,15 +305,16 @@ Public Class Button
                     xoffset = CInt(Me.Width / 2)
                 Case Drawing.ContentAlignment.BottomRight, Drawing.ContentAlignment.MiddleRight, Drawing.ContentAlignment.TopRight
                     al = StringAlignment.Far
-                    xoffset = Me.Right - e.Graphics.MeasureString(ntext, Me.Font).Width - 4
+                    xoffset = Me.Width - 4
             End Select
 
 
-            Dim stringF As New System.Drawing.StringFormat
-            stringF.Alignment = al
-            stringF.LineAlignment = StringAlignment.Center
+            Using stringF As New System.Drawing.StringFormat, textBrush As New SolidBrush(_ColorTable.TextColor)
+                stringF.Alignment = al
+                stringF.LineAlignment = StringAlignment.Center
 
-            e.Graphics.DrawString(ntext, Me.Font, New SolidBrush(_ColorTable.TextColor), xoffset, yoffset, stringF)
+                e.Graphics.DrawString(ntext, Me.Font, textBrush, xoffset, yoffset, stringF)
+            End Using
         Catch ex As Exception
 
         End Try
