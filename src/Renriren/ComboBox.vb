@@ -114,18 +114,21 @@ Public Class ComboBox
         If Not TextInputIsAllowed Then
             e.Handled = True
         End If
+        MyBase.OnKeyDown(e)
     End Sub
 
     Protected Overrides Sub OnKeyUp(ByVal e As System.Windows.Forms.KeyEventArgs)
         If Not TextInputIsAllowed Then
             e.Handled = True
         End If
+        MyBase.OnKeyUp(e)
     End Sub
 
     Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Not TextInputIsAllowed Then
             e.Handled = True
         End If
+        MyBase.OnKeyPress(e)
     End Sub
 
 
