@@ -94,12 +94,14 @@ Public Class ProgressBar
 
             ' LinearGradientBrush throws on a rectangle with zero width or height. The Catch then
             ' skips every later fill and the border lines.
+            If Me.Width - progressSize - 2 > 0 Then
             Using GBackgroundHigh As New LinearGradientBrush(UpperRight, ColorUpperRight, ColorLowerRight, LinearGradientMode.Vertical)
                 e.Graphics.FillRectangle(GBackgroundHigh, UpperRight)
             End Using
             Using GBackgroundLow As New LinearGradientBrush(LowerRight, ColorUpperLeft, ColorLowerLeft, LinearGradientMode.Vertical)
                 e.Graphics.FillRectangle(GBackgroundLow, LowerRight)
             End Using
+            End If
 
             ' This guard avoids the zero-width left rectangles that would throw when Value is 0.
             If progressSize > 0 Then
@@ -114,21 +116,23 @@ Public Class ProgressBar
 
             End If
 
+            Using BorderLeftPen As New Pen(_BorderLeftColor), BorderTopPen As New Pen(_BorderTopColor), BorderInnerPen As New Pen(_BorderInnerColor)
             'Outer Rectangle
-            e.Graphics.DrawLine(New Pen(_BorderLeftColor), 1, 1, Me.Width - 2, 1)
+            e.Graphics.DrawLine(BorderLeftPen, 1, 1, Me.Width - 2, 1)
             ' The outer Silver frame is drawn at full opacity. The two inner lines at alpha 128
             ' and 64 shade only the top and left edges.
-            e.Graphics.DrawLine(New Pen(_BorderLeftColor), 1, Me.Height - 2, Me.Width - 2, Me.Height - 2)
-            e.Graphics.DrawLine(New Pen(_BorderLeftColor), 1, 1, 1, Me.Height - 2)
-            e.Graphics.DrawLine(New Pen(_BorderLeftColor), Me.Width - 2, 1, Me.Width - 2, Me.Height - 3)
+            e.Graphics.DrawLine(BorderLeftPen, 1, Me.Height - 2, Me.Width - 2, Me.Height - 2)
+            e.Graphics.DrawLine(BorderLeftPen, 1, 1, 1, Me.Height - 2)
+            e.Graphics.DrawLine(BorderLeftPen, Me.Width - 2, 1, Me.Width - 2, Me.Height - 3)
 
             'Inner one pixel all around
-            e.Graphics.DrawLine(New Pen(_BorderTopColor), 2, 2, Me.Width - 3, 2)
-            e.Graphics.DrawLine(New Pen(_BorderTopColor), 2, 3, 2, Me.Height - 3)
+            e.Graphics.DrawLine(BorderTopPen, 2, 2, Me.Width - 3, 2)
+            e.Graphics.DrawLine(BorderTopPen, 2, 3, 2, Me.Height - 3)
 
             'Inner one pixel all around
-            e.Graphics.DrawLine(New Pen(_BorderInnerColor), 3, 3, Me.Width - 3, 3)
-            e.Graphics.DrawLine(New Pen(_BorderInnerColor), 3, 4, 3, Me.Height - 3)
+            e.Graphics.DrawLine(BorderInnerPen, 3, 3, Me.Width - 3, 3)
+            e.Graphics.DrawLine(BorderInnerPen, 3, 4, 3, Me.Height - 3)
+            End Using
         Catch ex As Exception
             ' Paint errors are only written to the console, which can leave the bar partly drawn.
             Console.WriteLine(ex.Message)
