@@ -77,6 +77,7 @@ Public Class RenrirenMenuButton
     Private Sub RenrirenMenuButton_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The label starts 5 pixels in, so a 5-pixel strip of pnlBack shows on the left edge. For
         ' example, a control 180 wide gives a label 175 wide at x = 5.
+        lblButton.Dock = DockStyle.None
         lblButton.Left = 5
         lblButton.Width = Width - 5
         lblButton.Height = Height
@@ -137,15 +138,23 @@ Public Class RenrirenMenuButton
 
     Private Sub lblButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblButton.MouseEnter
         Dim f As New Font(lblButton.Font, FontStyle.Bold Or FontStyle.Underline)
-        lblButton.Font = f
+        SetLabelFont(f)
         Cursor = Cursors.Hand
     End Sub
 
     Private Sub lblButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblButton.MouseLeave
         ' Drops the underline added on mouse enter and keeps the text bold.
         Dim f As New Font(lblButton.Font, FontStyle.Bold)
-        lblButton.Font = f
+        SetLabelFont(f)
         Cursor = Cursors.Default
+    End Sub
+
+    Private _labelFont As Font
+    Private Sub SetLabelFont(ByVal f As Font)
+        Dim old As Font = _labelFont
+        _labelFont = f
+        lblButton.Font = f
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 
     Private Sub lblButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblButton.Click
