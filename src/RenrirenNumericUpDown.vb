@@ -106,6 +106,7 @@ Partial Public Class RenrirenNumericUpDown
 
     Private Sub RenrirenNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ValueChanged
         SetColour()
+        RaiseEvent ValueChanged(Me, e)
     End Sub
 
     ' Block the default behaviour of the mousewheel changing the value of the input box
