@@ -5,7 +5,7 @@
 -- Types: Integer -> INTEGER; Single -> REAL; Double -> DOUBLE; Text(n) -> VARCHAR(n) COLLATE NOCASE
 -- (Jet compares text case-insensitively); Yes/No -> BOOLEAN (True = -1); OLE Object -> BLOB;
 -- AutoNumber -> INTEGER PRIMARY KEY AUTOINCREMENT. No FOREIGN KEYs: the DataSet has no relations.
--- "-- req": LoadIModuleShape (ConfigurationForm.4.vb) reads the column with a strict conversion, so it
+-- "-- req": LoadIModuleShape (ConfigurationForm.IModuleShape.vb) reads the column with a strict conversion, so it
 -- must be non-NULL and in range for the joined row to load. Join keys used there:
 --   Instrument.CompensationID -> Compensation.CompensationID
 --   Instrument.CharacterisationKey -> Characterisation.CharacterisationID
@@ -304,7 +304,7 @@ CREATE TABLE "Paste Errors" (
 );  -- the table Access makes when a paste fails: Instrument's columns, no key, unused
 
 -- Product rows: two gases, each with its own Characterisation, DefaultZalrinex, Compensation and
--- Linearisation row (same ID). Values fit WriteToIModule (ConfigurationForm.5.vb): byte fields 0..255,
+-- Linearisation row (same ID). Values fit WriteToIModule (ConfigurationForm.IModuleWrites.vb): byte fields 0..255,
 -- short fields up to 32767, names up to 16 characters, ModuleDescription up to 32. BaudRate and Parity
 -- are codes (2 = 19200 baud, 0 = no parity).
 
