@@ -14,10 +14,9 @@ Partial Public Class CalibrationForm
     ''' back so it runs again; otherwise the steps run in order 1 to 6, and any value past 6 matches no case.
     ''' </summary>
     Private Sub NextCalPrompt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NextCalPrompt.Click
-        Dim LastCalibrated As UInt32 = 0
         Dim TheDateNow As Date = Now
         Dim CalResult As String = String.Empty
-        Dim TimeStart As Integer = -10
+        Dim TimeLeft As Integer = -10
         Dim CalStatus As Integer = 0
 
         Try
@@ -74,7 +73,7 @@ Partial Public Class CalibrationForm
                     Me.Refresh()
                     ' -10 means no time has been read yet, so the first poll sets the progress bar
                     ' maximum from the device's remaining time.
-                    TimeStart = -10
+                    TimeLeft = -10
                     ' The level is written before interface mode 2 and the start command are sent.
                     gZalrinexLayer.CalibrationLevel = CType(CalibrationLevelValue.Value, Single)
                     gZalrinexLayer.WriteCalibrationLevel(gPortName, gModbusAddress)
@@ -90,15 +89,15 @@ Partial Public Class CalibrationForm
                         ' and is turned into the result text below.
                         Do
                             CalStatus = gZalrinexLayer.GetProductionCal(gPortName, gModbusAddress)
-                            If TimeStart = -10 Then
-                                TimeStart = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
-                                CalProgress.Max = TimeStart
+                            If TimeLeft = -10 Then
+                                TimeLeft = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
+                                CalProgress.Max = TimeLeft
                             Else
-                                TimeStart = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
+                                TimeLeft = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
                             End If
                             ' Progress counts up as the remaining time falls. For example, a first
                             ' reading of 120 and a later reading of 30 gives a value of 90.
-                            CalProgress.Value = CalProgress.Max - TimeStart
+                            CalProgress.Value = CalProgress.Max - TimeLeft
                             Threading.Thread.Sleep(500)
                             Application.DoEvents()
                         Loop While CalStatus = 1
@@ -107,13 +106,13 @@ Partial Public Class CalibrationForm
                         ' Same polling as the production branch, using the field commands.
                         Do
                             CalStatus = gZalrinexLayer.GetFieldCal(gPortName, gModbusAddress)
-                            If TimeStart = -10 Then
-                                TimeStart = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
-                                CalProgress.Max = TimeStart
+                            If TimeLeft = -10 Then
+                                TimeLeft = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
+                                CalProgress.Max = TimeLeft
                             Else
-                                TimeStart = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
+                                TimeLeft = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
                             End If
-                            CalProgress.Value = CalProgress.Max - TimeStart
+                            CalProgress.Value = CalProgress.Max - TimeLeft
                             Threading.Thread.Sleep(500)
                             Application.DoEvents()
                         Loop While CalStatus = 1
@@ -132,8 +131,7 @@ Partial Public Class CalibrationForm
 
                         ' Seconds since the 1970 epoch, measured from local Now rather than UTC.
                         ' For example, one minute past the epoch gives 60.
-                        LastCalibrated = CType(DateDiff(DateInterval.Second, #1/1/1970#, Now), UInt32)
-                        gZalrinexLayer.LastCalibratedTime = LastCalibrated
+                        gZalrinexLayer.LastCalibratedTime = CType(DateDiff(DateInterval.Second, #1/1/1970#, Now), UInt32)
                         gZalrinexLayer.LastCalibrateBy = Environment.UserName
                         gZalrinexLayer.WriteCalibration(gPortName, gModbusAddress, False)
                     End If

@@ -51,7 +51,7 @@ Partial Public Class CalibrationForm
                 ' panel value to be 4.
 
                 If gZalrinexLayer.Identification = "IRmax" Then
-                    AnalogueOutputUpdateValue.Value = CDec(4)
+                    AnalogueOutputUpdateValue.Value = 4
                 Else 'this ZalriNex assume 0 zero
                     AnalogueOutputUpdateValue.Value = 0
                 End If
@@ -88,9 +88,9 @@ Partial Public Class CalibrationForm
 
             ' Inhibit is set on a worker with no completion handler so the UI is not blocked. A
             ' failure there is swallowed and the form carries on.
-            Dim bgCL_Inhibit As New BackgroundWorker
-            AddHandler bgCL_Inhibit.DoWork, AddressOf Me.bgwInhibit_DoWork
-            bgCL_Inhibit.RunWorkerAsync()
+            Dim bgwInhibit As New BackgroundWorker
+            AddHandler bgwInhibit.DoWork, AddressOf Me.bgwInhibit_DoWork
+            bgwInhibit.RunWorkerAsync()
 
             Me.Cursor = Cursors.WaitCursor
             RaiseEvent SetMenuState(False)
@@ -436,7 +436,7 @@ Partial Public Class CalibrationForm
                 RaiseEvent ShowMessage(e.Error.Message)
                 Exit Sub
             End If
-            Dim tempMeasuredValue As Single = Nothing
+            Dim initialHighestReading As Single = Nothing
             Dim isIRMaxSensor As Boolean = False
 
             ' This comparison ignores case and surrounding spaces, unlike the exact "IRmax"
@@ -448,12 +448,12 @@ Partial Public Class CalibrationForm
                 ' Initial axis ceiling is 1600/FSD for IRmax and 10000/FSD otherwise. With FSD 20
                 ' the IRmax ceiling starts at 80, and a non-IRmax head with FSD 100 starts at 100.
                 ' The loop below can only raise it.
-                tempMeasuredValue = (1600 / CheckForNan(gZalrinexLayer.FSD, 20))
+                initialHighestReading = (1600 / CheckForNan(gZalrinexLayer.FSD, 20))
             Else
-                tempMeasuredValue = (10000 / CheckForNan(gZalrinexLayer.FSD, 100))
+                initialHighestReading = (10000 / CheckForNan(gZalrinexLayer.FSD, 100))
             End If
 
-            mHighestReading = tempMeasuredValue
+            mHighestReading = initialHighestReading
             mLowestReading = -5
 
             Dim NumberOfPoints As Integer = 0
@@ -462,7 +462,7 @@ Partial Public Class CalibrationForm
             ' spans the last 20 reads.
             Dim X As Double = mLoopCounter
             ' A failed read returns above, so only successful reads are plotted.
-            Dim Y As Double = CSng(GetFormatValue(CSng(e.Result), 2))
+            Dim Y As Double = GetFormatValue(CSng(e.Result), 2)
 
             RenrirenChart.Series(0).Points.AddXY(X, Y)
 
@@ -531,7 +531,7 @@ End Sub
         Try
             ' The manual output is reasserted at 0 on every poll before the feedback is read. The
             ' loop reading shown therefore always belongs to the zero level.
-            gZalrinexLayer.SetManualOutputLevel(gPortName, gModbusAddress, CSng(0))
+            gZalrinexLayer.SetManualOutputLevel(gPortName, gModbusAddress, 0)
             gZalrinexLayer.ReadAnalogueValues(gPortName, gModbusAddress)
 
         Catch ex As Exception
@@ -576,7 +576,7 @@ End Sub
         Try
             ' The output is driven to FullScale on every poll, so the span screen always shows the
             ' feedback at full scale.
-            gZalrinexLayer.SetManualOutputLevel(gPortName, gModbusAddress, CSng(FullScale))
+            gZalrinexLayer.SetManualOutputLevel(gPortName, gModbusAddress, FullScale)
             gZalrinexLayer.ReadAnalogueValues(gPortName, gModbusAddress)
 
         Catch ex As Exception

@@ -97,7 +97,7 @@ Partial Public Class CalibrationForm
     Private Sub PerformTrimButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PerformTrimButton.Click
         Dim BaseTrim As Single = 0.0
         Dim NewTrim As Single = 0.0
-        Dim rtn As Single
+        Dim AccumulatedTrim As Single
         Try
             Me.Cursor = Cursors.WaitCursor
             RaiseEvent ShowMessage(GetAPrompt("ZeroSpan"))
@@ -109,16 +109,16 @@ Partial Public Class CalibrationForm
                 NewTrim = Convert.ToSingle(0 - AnalogueOutputUpdateValue.Value)
             End If
             BaseTrim = gZalrinexLayer.GetZeroOffset(gPortName, gModbusAddress)
-            rtn = BaseTrim + NewTrim
+            AccumulatedTrim = BaseTrim + NewTrim
             ' The accumulated trim must stay within -3 to +3 inclusive; out of range nothing is
             ' written. Example: base 1.0 plus new -0.5 gives 0.5, so -0.5 is sent.
-            If rtn <= 3 And rtn >= -3 Then
+            If AccumulatedTrim <= 3 And AccumulatedTrim >= -3 Then
                 gZalrinexLayer.SetZeroOffset(gPortName, gModbusAddress, NewTrim)
-                MsgBox("Trim adjusted from " & BaseTrim.ToString & " to " & rtn.ToString)
+                MsgBox("Trim adjusted from " & BaseTrim.ToString & " to " & AccumulatedTrim.ToString)
                 RaiseEvent ShowMessage(GetAPrompt("Complete"))
-            ElseIf rtn >= 3 Then
+            ElseIf AccumulatedTrim >= 3 Then
                 RaiseEvent ShowMessage("Accumulated trim is above of the allowed range of +3. Current trim level is " & CStr(NewTrim))
-            ElseIf rtn <= -3 Then
+            ElseIf AccumulatedTrim <= -3 Then
                 RaiseEvent ShowMessage("Accumulated trim is below of the allowed range of -3. Current trim level is " & CStr(NewTrim))
             End If
 
@@ -251,12 +251,12 @@ Partial Public Class CalibrationForm
     End Sub
 
     Private Sub NextZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextZero.Click
-        Const FailCalThreshold As Integer = -10
+        Const TimeLeftNotRead As Integer = -10
 
         Dim StartZeroDateTime As Date = Now
-        Dim RtnVal As Integer = 0
+        Dim ZeroStatus As Integer = 0
         Dim ZeroResult As String = String.Empty
-        Dim TimeLeft As Integer = FailCalThreshold
+        Dim TimeLeft As Integer = TimeLeftNotRead
         Dim zerotime As UInt32 = 0
         Try
             Me.Cursor = Cursors.WaitCursor
@@ -286,11 +286,11 @@ Partial Public Class CalibrationForm
                     If isProduction Then
                         gZalrinexLayer.StartProductionZero(gPortName, gModbusAddress)
                         Do
-                            RtnVal = gZalrinexLayer.GetProductionZero(gPortName, gModbusAddress)
-                            ' TimeLeft starts at FailCalThreshold (-10) as a first-pass marker:
+                            ZeroStatus = gZalrinexLayer.GetProductionZero(gPortName, gModbusAddress)
+                            ' TimeLeft starts at TimeLeftNotRead (-10) as a first-pass marker:
                             ' only the first poll sets the progress bar maximum, later polls only
                             ' move the bar.
-                            If TimeLeft = FailCalThreshold Then
+                            If TimeLeft = TimeLeftNotRead Then
                                 TimeLeft = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
                                 ' A reply of -1 becomes 1 so the progress maximum is positive; the
                                 ' bar then shows 0 of 1 until the countdown ends.
@@ -305,14 +305,14 @@ Partial Public Class CalibrationForm
                             ' CancelZero were disabled above so this pump cannot start a second
                             ' zero or close the wizard.
                             Application.DoEvents()
-                        Loop While RtnVal = 1 'busy/ or done 
+                        Loop While ZeroStatus = 1 'busy/ or done 
 
                     Else
                         gZalrinexLayer.StartFieldZero(gPortName, gModbusAddress)
                         Do
-                            RtnVal = gZalrinexLayer.GetFieldZero(gPortName, gModbusAddress)
+                            ZeroStatus = gZalrinexLayer.GetFieldZero(gPortName, gModbusAddress)
 
-                            If TimeLeft = FailCalThreshold Then
+                            If TimeLeft = TimeLeftNotRead Then
                                 TimeLeft = gZalrinexLayer.GetTimeLeft(gPortName, gModbusAddress)
                                 If TimeLeft = -1 Then TimeLeft = 1
                                 ZeroProgress.Max = TimeLeft
@@ -323,12 +323,12 @@ Partial Public Class CalibrationForm
                             ZeroProgress.Value = ZeroProgress.Max - TimeLeft
                             Application.DoEvents()
 
-                        Loop While RtnVal = 1 'busy/ or done
+                        Loop While ZeroStatus = 1 'busy/ or done
 
                         'If result=passed then set zero done flag.
 
                     End If
-                    ZeroResult = GetZeroResult(RtnVal)
+                    ZeroResult = GetZeroResult(ZeroStatus)
                     ZeroProgress.Visible = False
                     CancelZero.Enabled = True
                     ' Pass is detected by comparing prompt text, so it relies on GetAPrompt
