@@ -231,7 +231,7 @@ Module CommonDeclarations
     'Utility method to search for the location of the database
     Public Function GetDBPath() As String
         'alter this next function depending on where the database is located
-        Dim databasesetting As String = CStr(String.Empty)
+        Dim databasesetting As String = String.Empty
         Try
             ' GetSetting reads the current user's VB settings for this product and returns the
             ' default when the value is missing. CommonAppDataPath creates its folder and includes

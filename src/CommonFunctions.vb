@@ -160,26 +160,21 @@ Module CommonFunctions
         Try
             If IsBold = True Then
                 If ShouldUnderline = True Then
-                    Dim newFont As Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Underline Or System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                    aButton.Font = newFont
+                    aButton.Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Underline Or System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 Else
-                    Dim newFont As Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                    aButton.Font = newFont
+                    aButton.Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 End If
 
             Else
                 If ShouldUnderline = True Then
-                    Dim newFont As Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                    aButton.Font = newFont
+                    aButton.Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 Else
-                    Dim newFont As Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                    aButton.Font = newFont
+                    aButton.Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 End If
             End If
 
         Catch ex As Exception
-            Dim newFont As Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-            aButton.Font = newFont
+            aButton.Font = New Font("Segoe UI", fontSize, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         End Try
     End Sub
 
@@ -873,25 +868,25 @@ Module CommonFunctions
 
     Public Function PadtheString(ByVal theString As String, ByVal NumberOfCharacters As Integer) As String
         Dim j As Integer = 0
-        Dim Calculatedtime As String = String.Empty
+        Dim paddedString As String = String.Empty
 
         Try
 
 
-            Calculatedtime = theString
-            If Calculatedtime.Length < NumberOfCharacters Then
-                For j = (Calculatedtime.Length + 1) To NumberOfCharacters
-                    Calculatedtime = Calculatedtime & " "
+            paddedString = theString
+            If paddedString.Length < NumberOfCharacters Then
+                For j = (paddedString.Length + 1) To NumberOfCharacters
+                    paddedString = paddedString & " "
                 Next
             Else
-                Calculatedtime = Mid(Calculatedtime, 1, NumberOfCharacters)
+                paddedString = Mid(paddedString, 1, NumberOfCharacters)
             End If
 
 
         Catch ex As Exception
-            Calculatedtime = theString
+            paddedString = theString
         Finally
-            PadtheString = Calculatedtime
+            PadtheString = paddedString
 
         End Try
 

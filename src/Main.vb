@@ -42,7 +42,7 @@ Public Class Main
     ''' Each page field holds an instance from construction, so KillForms can call Close and
     ''' ExitManual before any page has been opened.
     ''' </summary>
-    Private WithEvents NewSelected As New ConfigurationForm
+    Private WithEvents NewConfiguration As New ConfigurationForm
     Private WithEvents NewCalibration As New CalibrationForm(False)
     Private WithEvents NewFaults As New FaultStatusForm
     Private WithEvents NewSettings As New SettingsForm
@@ -501,7 +501,7 @@ Public Class Main
 #End Region
 
 #Region "Closing function"
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             SetTheMainFormSize()
 
@@ -566,11 +566,11 @@ Public Class Main
 #Region "Common Functions"
 
     Private Function RegistryValueExists(ByVal theValues As String(), ByVal theValue As String) As Boolean
-        Dim found As Integer = 0
+        Dim index As Integer = 0
 
         Try
-            For found = theValues.GetLowerBound(0) To theValues.GetUpperBound(0)
-                If theValues(found) = theValue Then
+            For index = theValues.GetLowerBound(0) To theValues.GetUpperBound(0)
+                If theValues(index) = theValue Then
                     Exit For
                 End If
             Next
@@ -588,13 +588,13 @@ Public Class Main
     Private Function KillForms() As Boolean
         Dim Success As Boolean = False
         Try
-            NewSelected.Dock = DockStyle.None
+            NewConfiguration.Dock = DockStyle.None
             NewFaults.Dock = DockStyle.None
             NewCalibration.Dock = DockStyle.None
             NewSettings.Dock = DockStyle.None
             NewQuickInfo.Dock = DockStyle.None
             NewRamp.Dock = DockStyle.None
-            NewSelected.Close()
+            NewConfiguration.Close()
             NewFaults.Close()
             NewCalibration.Close()
             NewSettings.Close()
@@ -617,7 +617,7 @@ Public Class Main
     ''' This is bound through Handles to the WithEvents page fields and is also attached with
     ''' AddHandler to the settings form and gZalrinexLayer.
     ''' </summary>
-    Private Function ShowMessage(ByVal aMessage As String) As Boolean Handles NewSelected.ShowMessage, NewCalibration.ShowMessage, NewFaults.ShowMessage, NewRamp.ShowMessage
+    Private Function ShowMessage(ByVal aMessage As String) As Boolean Handles NewConfiguration.ShowMessage, NewCalibration.ShowMessage, NewFaults.ShowMessage, NewRamp.ShowMessage
         Try
             theMessage.AppendText(aMessage & vbCrLf)
 
@@ -629,7 +629,7 @@ Public Class Main
         Return True
     End Function
 
-    Private Function SetMenuState(ByVal bState As Boolean) As Boolean Handles NewSelected.SetMenuState, NewCalibration.SetMenuState, NewFaults.SetMenuState
+    Private Function SetMenuState(ByVal bState As Boolean) As Boolean Handles NewConfiguration.SetMenuState, NewCalibration.SetMenuState, NewFaults.SetMenuState
         Try
             MenuPanel.Enabled = bState
             pnlToolstrip.Enabled = bState
@@ -836,7 +836,7 @@ Public Class Main
 
                     Case PanelType.Configuration
                         NewPanel = New ConfigurationForm
-                        NewSelected = DirectCast(NewPanel, ConfigurationForm)
+                        NewConfiguration = DirectCast(NewPanel, ConfigurationForm)
 
                     Case PanelType.Faults
                         NewPanel = New FaultStatusForm
@@ -975,7 +975,7 @@ Public Class Main
 
 #Region "Tree Options"
     Private Sub AddSectionToList(ByVal PortName As String, ByVal topCount As Integer, ByVal thread As BackgroundWorker)
-        Dim CheckVal As Integer = 0
+        Dim dotPosition As Integer = 0
         Dim Extra As String = String.Empty
         Dim indexNo As Integer = -1
         Dim SerialNumber As String = String.Empty
@@ -1012,9 +1012,9 @@ Public Class Main
                             ' removed. For example, "V1.23" has its dot at 3, Mid gives "1.", and
                             ' the result is 1. A text with no dot gives 0. A non-numeric remainder
                             ' makes CInt throw, which ends this port's loop.
-                            CheckVal = InStr(VersionNumber, ".")
-                            If (CheckVal <> 0) Then
-                                indexNo = CInt(Mid(VersionNumber, 2, CheckVal - 1).Replace("i", "").Replace(" ", "").Replace(".", ""))
+                            dotPosition = InStr(VersionNumber, ".")
+                            If (dotPosition <> 0) Then
+                                indexNo = CInt(Mid(VersionNumber, 2, dotPosition - 1).Replace("i", "").Replace(" ", "").Replace(".", ""))
                             Else
                                 indexNo = 0
                             End If

@@ -137,15 +137,13 @@ Public Class RenrirenMenuButton
     End Sub
 
     Private Sub lblButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblButton.MouseEnter
-        Dim f As New Font(lblButton.Font, FontStyle.Bold Or FontStyle.Underline)
-        SetLabelFont(f)
+        SetLabelFont(New Font(lblButton.Font, FontStyle.Bold Or FontStyle.Underline))
         Cursor = Cursors.Hand
     End Sub
 
     Private Sub lblButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblButton.MouseLeave
         ' Drops the underline added on mouse enter and keeps the text bold.
-        Dim f As New Font(lblButton.Font, FontStyle.Bold)
-        SetLabelFont(f)
+        SetLabelFont(New Font(lblButton.Font, FontStyle.Bold))
         Cursor = Cursors.Default
     End Sub
 

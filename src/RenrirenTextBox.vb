@@ -59,7 +59,7 @@ Public Class RenrirenTextBox
         End Get
     End Property
 
-    Private Sub chkBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles MyBase.TextChanged
+    Private Sub RenrirenTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles MyBase.TextChanged
         If MyBase.Text = originalText Then
             BackColor = originalBackColor
         Else
@@ -68,7 +68,7 @@ Public Class RenrirenTextBox
         RaiseEvent TextChanged(sender, e)
     End Sub
 
-    Private Sub txtBox_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub RenrirenTextBox_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         If _numericOnly = True Then
             ' Only digits, backspace, '.' and Enter get through; any other key is marked handled,
             ' so it reaches neither the box nor the KeyPress subscribers.

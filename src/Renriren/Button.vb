@@ -251,9 +251,9 @@ Public Class Button
 
                 e.Graphics.FillRectangle(capsuleGradientBrush, lowerRegionRect)
             End Using
-            Using lowerRegionBrush As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(upperRegionRect, _ColorTable.ShineHigh, _ColorTable.ShineLow, Drawing2D.LinearGradientMode.Vertical)
+            Using upperRegionBrush As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(upperRegionRect, _ColorTable.ShineHigh, _ColorTable.ShineLow, Drawing2D.LinearGradientMode.Vertical)
 
-                e.Graphics.FillRectangle(lowerRegionBrush, upperRegionRect)
+                e.Graphics.FillRectangle(upperRegionBrush, upperRegionRect)
             End Using
             Using pTop As New Pen(_ColorTable.BorderTop), pBottom As New Pen(_ColorTable.BorderBottom), pLeft As New Pen(_ColorTable.BorderLeft), pRight As New Pen(_ColorTable.BorderRight)
                 e.Graphics.DrawLine(pTop, 1, 1, Me.Width - 2, 1)

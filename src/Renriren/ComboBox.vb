@@ -132,7 +132,7 @@ Public Class ComboBox
     End Sub
 
 
-    Private Sub RenrirenComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SelectedIndexChanged
+    Private Sub ComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SelectedIndexChanged
         ' The timer delays Select(0, 0) until after the selection change finishes, which clears
         ' the highlighted text. The Tick handler disables it, so it fires once.
         Timer1.Enabled = True

@@ -85,9 +85,9 @@ Public Class ProgressBar
         Dim ColorUpperLeftFocus As Color = RenrirenOrange()
         Dim ColorLowerLeftFocus As Color = Color.FromArgb(204, 149, 48)
 
-        Dim _BorderLeftColor = Color.Silver
-        Dim _BorderTopColor = Color.FromArgb(128, _BorderLeftColor)
-        Dim _BorderInnerColor = Color.FromArgb(64, _BorderLeftColor)
+        Dim outerBorderColor = Color.Silver
+        Dim _BorderTopColor = Color.FromArgb(128, outerBorderColor)
+        Dim _BorderInnerColor = Color.FromArgb(64, outerBorderColor)
 
 
         Try
@@ -116,14 +116,14 @@ Public Class ProgressBar
 
             End If
 
-            Using BorderLeftPen As New Pen(_BorderLeftColor), BorderTopPen As New Pen(_BorderTopColor), BorderInnerPen As New Pen(_BorderInnerColor)
+            Using outerBorderPen As New Pen(outerBorderColor), BorderTopPen As New Pen(_BorderTopColor), BorderInnerPen As New Pen(_BorderInnerColor)
             'Outer Rectangle
-            e.Graphics.DrawLine(BorderLeftPen, 1, 1, Me.Width - 2, 1)
+            e.Graphics.DrawLine(outerBorderPen, 1, 1, Me.Width - 2, 1)
             ' The outer Silver frame is drawn at full opacity. The two inner lines at alpha 128
             ' and 64 shade only the top and left edges.
-            e.Graphics.DrawLine(BorderLeftPen, 1, Me.Height - 2, Me.Width - 2, Me.Height - 2)
-            e.Graphics.DrawLine(BorderLeftPen, 1, 1, 1, Me.Height - 2)
-            e.Graphics.DrawLine(BorderLeftPen, Me.Width - 2, 1, Me.Width - 2, Me.Height - 3)
+            e.Graphics.DrawLine(outerBorderPen, 1, Me.Height - 2, Me.Width - 2, Me.Height - 2)
+            e.Graphics.DrawLine(outerBorderPen, 1, 1, 1, Me.Height - 2)
+            e.Graphics.DrawLine(outerBorderPen, Me.Width - 2, 1, Me.Width - 2, Me.Height - 3)
 
             'Inner one pixel all around
             e.Graphics.DrawLine(BorderTopPen, 2, 2, Me.Width - 3, 2)
