@@ -281,12 +281,12 @@ Partial Public Class ConfigurationForm
         ' below retries on.
         Dim zalrinexResponse As String = "Error"
         Dim tries As Integer
-        Dim responseMessage() As Byte
+        Dim requestMessage() As Byte
 
         ' The request is sent at most twice. The loop stops at the first accepted send.
         Do
-            responseMessage = CommonFunctions.CreateReadMessageWrap(1, address, length)
-            success = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, responseMessage)
+            requestMessage = CommonFunctions.CreateReadMessageWrap(1, address, length)
+            success = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, requestMessage)
             tries += 1
         Loop While ((tries < 2) And (success = False))
 

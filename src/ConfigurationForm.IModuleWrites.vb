@@ -429,7 +429,7 @@ Partial Public Class ConfigurationForm
             Next
 
             '11. Write Character Data Send
-            Dim Success9 As Boolean = False
+            Dim requestAccepted As Boolean = False
             Dim ReverseArray() As Byte
             ' The checksum bytes are reversed into most-significant-first order, like the field
             ' writes, and sent as two registers to 1302. Nothing is sent if the checksum has only
@@ -441,7 +441,7 @@ Partial Public Class ConfigurationForm
 
             If ReverseArray.GetUpperBound(0) > 0 Then
                 Dim WriteToAddress() As Byte = CreateWriteMessageWrap(ReverseArray, 1, 1302, 2)
-                Success9 = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, WriteToAddress)
+                requestAccepted = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, WriteToAddress)
             End If
 
             '12. Write Character Data Status - Complete
@@ -451,19 +451,19 @@ Partial Public Class ConfigurationForm
             ReturnValue(1) = 2
             ' This writes 2 to 1303, after the erase step wrote 1 there.
             Dim WriteToAddress1 As Byte() = CreateWriteMessageWrap(ReturnValue, 1, 1303, 1)
-            Success9 = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, WriteToAddress1)
+            requestAccepted = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, WriteToAddress1)
 
             '14. Write Character Data Status Complete
             WriteToAddress1 = CreateReadMessageWrap(1, 1304, 1)
             ' One retry follows if this read request fails; the reply is read only after a
             ' successful request.
-            Success9 = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, WriteToAddress1)
-            If Success9 Then
+            requestAccepted = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, WriteToAddress1)
+            If requestAccepted Then
                 lin = CStr(CInt(gZalrinexLayer.GetAPTCUInteger(portname, mbadd)))
             Else
                 WriteToAddress1 = CreateReadMessageWrap(1, 1304, 1)
-                Success9 = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, WriteToAddress1)
-                If Success9 Then
+                requestAccepted = gZalrinexLayer.SetAByteSet(portname, mbadd, 2000, WriteToAddress1)
+                If requestAccepted Then
                     lin = CStr(CInt(gZalrinexLayer.GetAPTCUInteger(portname, mbadd)))
                 End If
             End If
@@ -471,7 +471,7 @@ Partial Public Class ConfigurationForm
             ' The outcome rests only on this status, because the results of the individual field
             ' writes are never checked. Only "4" counts as success. Codes not listed below produce
             ' only the failure prompt.
-            If Success9 Then
+            If requestAccepted Then
                 'first, read 1304 value.
                 If lin = "4" Then
                     ' 2504 is set to 7 twice, with a 15 s wait after each, and the private
@@ -588,7 +588,7 @@ Partial Public Class ConfigurationForm
         If gUnitPercentageOfRange Then
             retVal = CheckForNan(value, 0)
         Else
-            retVal = CSng(offset + ((fsd / 100) * CheckForNan(value, 0)))
+            retVal = offset + ((fsd / 100) * CheckForNan(value, 0))
         End If
         Return retVal
     End Function

@@ -35,7 +35,7 @@ Partial Public Class ConfigurationForm
         Dim sChar As String
         Dim sIdstring As String
         Dim sLongstring As String
-        Dim fsdConstant As Single
+        Dim fullScaleDeflection As Single
         Dim bIRMAX As Boolean = False
         Dim fsdFactor As Single
 
@@ -51,14 +51,14 @@ Partial Public Class ConfigurationForm
             bIRMAX = True
         End If
         Try
-            fsdConstant = CheckForNan(Convert.ToSingle(FSDValue.Value), 0)
+            fullScaleDeflection = CheckForNan(Convert.ToSingle(FSDValue.Value), 0)
             fsdFactor = 0
             If bIRMAX Then
                 ' With the sensor range at 100, an FSD of 50 gives 1600 / 50 = 32 for IRMAX and
                 ' 10000 / 50 = 200 otherwise. A range of 50 halves these to 16 and 100.
-                fsdFactor = 1600.0F / fsdConstant
+                fsdFactor = 1600.0F / fullScaleDeflection
             Else
-                fsdFactor = 10000.0F / fsdConstant
+                fsdFactor = 10000.0F / fullScaleDeflection
             End If
             fsdFactor = fsdFactor * (gZalrinexLayer.IModuleSensorRange / 100)
             ' Rounds in Decimal, then stores back into a Single, so the value written is the
@@ -373,7 +373,7 @@ Partial Public Class ConfigurationForm
             ' Need to get UID (IData 3-6) and decimal point (Idata 7) from iModule
             gZalrinexLayer.ReadIModule(gPortName, gModbusAddress)
             ' UID and decimal point are read back from the module and written back unchanged.
-            arrTemp = BitConverter.GetBytes(CInt(gZalrinexLayer.IModuleUID))
+            arrTemp = BitConverter.GetBytes(gZalrinexLayer.IModuleUID)
             iCursor = arrTemp.GetLowerBound(0)
             iByteLen = arrTemp.GetUpperBound(0)
             ReDim Preserve arrCfgData(iByteLen)

@@ -260,15 +260,15 @@ Partial Public Class ConfigurationForm
 
   Private Sub SetupConfigHost()
 
-    Dim typicalHoldTime As Single = 0.0F
+    Dim holdTimeoutMinutes As Single = 0.0F
     Dim a As Single
-    Dim defaultZeroRange As Single = 0.0F
+    Dim fsdFactor As Single = 0.0F
 
-    Dim showNegativeValues As Boolean = False
-    Dim highestPermissibleFactoryCalibration As Single
+    Dim isIRmax As Boolean = False
+    Dim fullScaleDeflection As Single
 
-    defaultZeroRange = CheckForNan(gZalrinexLayer.FSD, 0)
-    typicalHoldTime = 0
+    fsdFactor = CheckForNan(gZalrinexLayer.FSD, 0)
+    holdTimeoutMinutes = 0
     ' The FSD limits follow the sensor range. For a range of 100, the second and third arguments
     ' are 25 and 200.
     FSDValue.Setup(1, gZalrinexLayer.IModuleSensorRange / 4, 2 * gZalrinexLayer.IModuleSensorRange)
@@ -281,7 +281,7 @@ Partial Public Class ConfigurationForm
     ' The comparison ignores case and surrounding spaces. IRMAX heads get the 0 to 4 and 20 to 24
     ' ranges; other heads get -150 to 0 and 100 to 200.
     If UCase(Trim(LTrim(gZalrinexLayer.Identification))) = "IRMAX" Then
-      showNegativeValues = True
+      isIRmax = True
       StartupInhibitLevelValue.Setup(0, 1, 4)
       OperationalInhibitLevelValue.Setup(0, 1, 4)
       ErrorLevelValue.Setup(0, 1, 3)
@@ -298,18 +298,18 @@ Partial Public Class ConfigurationForm
       OutputLimitUpperValue.Setup(1, 100, 200)
     End If
 
-    If showNegativeValues Then
+    If isIRmax Then
       ' Worked example for IRMAX heads: with an FSD of 100 and a sensor range of 100, this gives
       ' 1600 / 100 * (100 / 100) = 16.
-      highestPermissibleFactoryCalibration = 1600 / CheckForNan(defaultZeroRange, 20) * (gZalrinexLayer.IModuleSensorRange / 100)
+      fullScaleDeflection = 1600 / CheckForNan(fsdFactor, 20) * (gZalrinexLayer.IModuleSensorRange / 100)
 
-      FSDValue.Value = CheckForNan(highestPermissibleFactoryCalibration, 20)
+      FSDValue.Value = CheckForNan(fullScaleDeflection, 20)
     Else
       ' Worked example for other heads: with an FSD of 100 and a sensor range of 100, this gives
       ' 10000 / 100 * 1 = 100.
-      highestPermissibleFactoryCalibration = 10000 / CheckForNan(defaultZeroRange, 100) * (gZalrinexLayer.IModuleSensorRange / 100)
+      fullScaleDeflection = 10000 / CheckForNan(fsdFactor, 100) * (gZalrinexLayer.IModuleSensorRange / 100)
 
-      FSDValue.Value = CheckForNan(highestPermissibleFactoryCalibration, 100)
+      FSDValue.Value = CheckForNan(fullScaleDeflection, 100)
     End If
 
 
@@ -333,12 +333,12 @@ Partial Public Class ConfigurationForm
 
     ' The Setup calls above run first, so each control already has the range for this head type
     ' when its value is set.
-    StartupInhibitLevelValue.Value = DeviceToPC(gZalrinexLayer.StartupInhibitLevel, defaultZeroRange, showNegativeValues)
-    OperationalInhibitLevelValue.Value = DeviceToPC(gZalrinexLayer.OperationalInhibitLevel, defaultZeroRange, showNegativeValues)
-    ErrorLevelValue.Value = DeviceToPC(gZalrinexLayer.ErrorLevel, defaultZeroRange, showNegativeValues)
-    WarningOutputLevelValue.Value = DeviceToPC(gZalrinexLayer.WarningOutputLevel, defaultZeroRange, showNegativeValues)
-    OutputLimitLowerValue.Value = DeviceToPC(gZalrinexLayer.OutputLimitLower, defaultZeroRange, showNegativeValues)
-    OutputLimitUpperValue.Value = DeviceToPC(gZalrinexLayer.OutputLimitUpper, defaultZeroRange, showNegativeValues)
+    StartupInhibitLevelValue.Value = DeviceToPC(gZalrinexLayer.StartupInhibitLevel, fsdFactor, isIRmax)
+    OperationalInhibitLevelValue.Value = DeviceToPC(gZalrinexLayer.OperationalInhibitLevel, fsdFactor, isIRmax)
+    ErrorLevelValue.Value = DeviceToPC(gZalrinexLayer.ErrorLevel, fsdFactor, isIRmax)
+    WarningOutputLevelValue.Value = DeviceToPC(gZalrinexLayer.WarningOutputLevel, fsdFactor, isIRmax)
+    OutputLimitLowerValue.Value = DeviceToPC(gZalrinexLayer.OutputLimitLower, fsdFactor, isIRmax)
+    OutputLimitUpperValue.Value = DeviceToPC(gZalrinexLayer.OutputLimitUpper, fsdFactor, isIRmax)
 
 
     ' This must come after SelectedIndex is set, because these labels copy the selected unit text.
@@ -358,14 +358,14 @@ Partial Public Class ConfigurationForm
 
     Select Case a
       Case Is < 1
-        typicalHoldTime = 1
+        holdTimeoutMinutes = 1
       Case Is > 15
-        typicalHoldTime = 15
+        holdTimeoutMinutes = 15
       Case Else
-        typicalHoldTime = a
+        holdTimeoutMinutes = a
     End Select
 
-    OutputHoldTimeoutValue.Value = typicalHoldTime
+    OutputHoldTimeoutValue.Value = holdTimeoutMinutes
 
     ObscurationWarningLevelValue.Value = CheckForNan(gZalrinexLayer.ObscurationWarningOutputLevel, 0)
 
@@ -404,8 +404,8 @@ Partial Public Class ConfigurationForm
     End If
 
     ' Warning and error levels can only be edited on IRMAX heads.
-    WarningOutputLevelValue.Enabled = showNegativeValues
-    ErrorLevelValue.Enabled = showNegativeValues
+    WarningOutputLevelValue.Enabled = isIRmax
+    ErrorLevelValue.Enabled = isIRmax
     ConfigureHostPanel.Dock = DockStyle.Fill
     ConfigureHostPanel.Enabled = True
 
@@ -414,7 +414,6 @@ Partial Public Class ConfigurationForm
   Private Sub SetupConfigImodule()
 
 
-    Dim defaultCalibrationLevel As Single = 1.0F
 
 
     If gZalrinexLayer.ZeroSuppression >= 0 And gZalrinexLayer.ZeroSuppression <= 3 Then
@@ -425,10 +424,9 @@ Partial Public Class ConfigurationForm
       ZeroSuppressionValue.SelectedIndex = 0
     End If
 
-    defaultCalibrationLevel = CheckForNan(gZalrinexLayer.DefaultCalibrationLevel, 0)
 
 
-    CalibrationLevelValue.Value = defaultCalibrationLevel
+    CalibrationLevelValue.Value = CheckForNan(gZalrinexLayer.DefaultCalibrationLevel, 0)
 
     DisplayNameValue.Text = gZalrinexLayer.DisplayName.Trim(" "c)
     DisplayUnitsValue.Text = gZalrinexLayer.DisplayUnits.Trim(" "c)

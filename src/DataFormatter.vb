@@ -62,14 +62,14 @@ Friend Class DataFormatter
                     workingString = Mid(workingString, 1, registerNumber)
                 ElseIf workingString.Length < registerNumber Then
                     For count As Integer = workingString.Length + 1 To registerNumber
-                        workingString &= " "
+                        workingString &= SingleSpace
                     Next count
                 End If
             Else
                 workingString = Trim(LTrim(workingString))
             End If
             'separate data...if the data has spaces between bytes, then separate on those spaces, if not, separate on \s
-            If InStr(workingString, " ") <> 0 Then
+            If InStr(workingString, SingleSpace) <> 0 Then
                 ' Both string branches split the text into single characters the same way, whether
                 ' or not a space was found.
                 If inputType = ReadWriteFormats.FormatIsString Then
@@ -94,7 +94,7 @@ Friend Class DataFormatter
                 Else
                     ' Split keeps empty pieces, so a doubled space yields an empty piece, which
                     ' HexToDecimal turns into a zero byte.
-                    tmpBytes = workingString.Split(CChar(" "))
+                    tmpBytes = workingString.Split(CChar(SingleSpace))
                 End If
             Else
                 pieceString = workingString
@@ -138,8 +138,7 @@ Friend Class DataFormatter
             End If
 
 
-            Dim upperBound As Integer = tmpBytes.GetUpperBound(0)
-            ReDim outputData(upperBound)
+            ReDim outputData(tmpBytes.GetUpperBound(0))
             If inputType = ReadWriteFormats.FormatIsHex Or inputType = ReadWriteFormats.FormatIsString Then
                 For count As Integer = tmpBytes.GetLowerBound(0) To tmpBytes.GetUpperBound(0)
                     outputData(count) = tmpBytes(count)
@@ -192,10 +191,10 @@ Friend Class DataFormatter
             Dim originalSize As Integer = registerNumber * 2
             Dim workingString As String = writeData
             'separate data...if the data has spaces between bytes, then separate on those spaces, if not, separate on \s
-            If InStr(workingString, " ") <> 0 Then
+            If InStr(workingString, SingleSpace) <> 0 Then
                 ' The text is not trimmed before splitting here, so a leading or trailing space
                 ' adds an empty piece that is sent as a zero byte: "01 02 " gives 01 02 00.
-                tmpBytes = workingString.Split(CChar(" "))
+                tmpBytes = workingString.Split(CChar(SingleSpace))
 
             Else
                 pieceString = Trim(LTrim(workingString))
@@ -288,7 +287,7 @@ Friend Class DataFormatter
                 If hexRequired Then
                     aPiece = Hex(variantBytes(count))
                     If aPiece.Length = 1 Then
-                        aPiece = "0" & aPiece
+                        aPiece = HexNull & aPiece
                     End If
                     aPiece = aPiece & SingleSpace
                     returnString &= aPiece
@@ -333,11 +332,9 @@ Friend Class DataFormatter
                                              ByVal isWrite As Boolean, _
                                              ByVal readType As Integer) As String
         Dim returnString As String = String.Empty
-        Dim writeRead As Boolean
         Try
-            writeRead = isWrite
 
-            If writeRead Then
+            If isWrite Then
                 'The format is OK
                 returnString = vbTab & "OK"
             Else
@@ -459,7 +456,7 @@ Friend Class DataFormatter
                 For count = tmpBytes.GetUpperBound(0) To tmpBytes.GetLowerBound(0) Step -1
                     workVar = Hex(tmpBytes(count))
                     If workVar.Length < 2 Then
-                        workVar = "0" & workVar
+                        workVar = HexNull & workVar
                     End If
                     currentFormat &= workVar
                     currentFormat &= SingleSpace
@@ -515,7 +512,7 @@ Friend Class DataFormatter
                 If ReadBytes(byteCount) > 0 Then
                     Dim hexPiece As String = Hex(ReadBytes(byteCount))
                     If hexPiece.Length < 2 Then
-                        hexPiece = "0" & hexPiece
+                        hexPiece = HexNull & hexPiece
                     End If
                     returnString &= hexPiece
                 End If

@@ -216,7 +216,7 @@ Public Class Linearisation
     ''' <summary>
     ''' Int32, while the other flag-like fields are UShort. It is exposed as UseIdealGasLaw.
     ''' </summary>
-    Private mUseGasLaw As Int32 = 0
+    Private mUseIdealGasLaw As Int32 = 0
     Private mVerificationCode As UInt32 = 0
 
     Public Property ModuleDescription() As String
@@ -2382,16 +2382,16 @@ Public Class Linearisation
     End Property
 
     ''' <summary>
-    ''' Backed by mUseGasLaw. Any Int32 is accepted; the setter does not restrict it to particular
+    ''' Backed by mUseIdealGasLaw. Any Int32 is accepted; the setter does not restrict it to particular
     ''' values.
     ''' </summary>
     Public Property UseIdealGasLaw() As Int32
         Get
-            Dim rc As Int32 = mUseGasLaw
+            Dim rc As Int32 = mUseIdealGasLaw
             Return rc
         End Get
         Set(ByVal value As Int32)
-            mUseGasLaw = value
+            mUseIdealGasLaw = value
         End Set
     End Property
 
