@@ -14,7 +14,6 @@ Partial Public Class CalibrationForm
     ''' back so it runs again; otherwise the steps run in order 1 to 6, and any value past 6 matches no case.
     ''' </summary>
     Private Sub NextCalPrompt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NextCalPrompt.Click
-        Dim TheDateNow As Date = Now
         Dim CalResult As String = String.Empty
         Dim TimeLeft As Integer = -10
         Dim CalStatus As Integer = 0

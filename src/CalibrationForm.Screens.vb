@@ -21,7 +21,6 @@ Partial Public Class CalibrationForm
             Exit Sub
 
         Else
-            Dim NewMeasuredLevelData As String = String.Empty
             Dim NewMeasuredLevel As Single = 0
             Try
                 Me.Cursor = Cursors.WaitCursor
@@ -160,7 +159,6 @@ Partial Public Class CalibrationForm
     End Sub
 
     Private Sub SpanAdjustPrompt_Click(sender As System.Object, e As System.EventArgs)
-        Dim NewMeasuredLevelData As String = String.Empty
 
         Try
             Me.Cursor = Cursors.WaitCursor
@@ -224,8 +222,6 @@ Partial Public Class CalibrationForm
                 FieldCalButton.Click, _
                 ProductionZeroButton.Click, _
                 ProductionCalButton.Click
-        Dim myNow As DateTime = Now
-        Dim NewMeasuredLevelData As String = String.Empty
 
         Me.Cursor = Cursors.WaitCursor
 

@@ -253,7 +253,6 @@ Partial Public Class CalibrationForm
     Private Sub NextZero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextZero.Click
         Const TimeLeftNotRead As Integer = -10
 
-        Dim StartZeroDateTime As Date = Now
         Dim ZeroStatus As Integer = 0
         Dim ZeroResult As String = String.Empty
         Dim TimeLeft As Integer = TimeLeftNotRead

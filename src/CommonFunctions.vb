@@ -1121,7 +1121,6 @@ Module CommonFunctions
 
     Public Function StringFromBytes(bytes As Byte(), Optional startIndex As Integer = -1, Optional length As Integer = 16) As String
         bytes = CropArray(bytes, startIndex, length)
-        Dim temp As String = String.Empty
         Return DataFormatter.ConstructReadData(bytes, False, CommonDeclarations.InputType.eString)
     End Function
 

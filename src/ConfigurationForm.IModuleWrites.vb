@@ -423,10 +423,6 @@ Partial Public Class ConfigurationForm
             Loop
 
             ReturnValue = BitConverter.GetBytes(ConstructVerificationCode(1, VerificationCode))
-            Dim debugLine As String = ""
-            For i As Integer = 0 To VerificationCode.GetUpperBound(0)
-                debugLine &= VerificationCode(i) & ", "
-            Next
 
             '11. Write Character Data Send
             Dim requestAccepted As Boolean = False
@@ -546,13 +542,8 @@ Partial Public Class ConfigurationForm
             deviceAddress = gModbusAddress
         End If
 
-        Dim Success As Boolean = False
         Dim ReadFromAddress() As Byte
         Dim ReadCode As String = String.Empty
-        Dim lin As String = String.Empty
-        Dim ConfigVersion As String = String.Empty
-        Dim ty As Integer = 0
-        Dim sn As String = String.Empty
 
         Try
             gZalrinexLayer.SetPrivateInterface(portname, deviceAddress, 2)

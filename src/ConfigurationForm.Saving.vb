@@ -34,7 +34,6 @@ Partial Public Class ConfigurationForm
         Dim s As Single
         Dim sChar As String
         Dim sIdstring As String
-        Dim sLongstring As String
         Dim fullScaleDeflection As Single
         Dim bIRMAX As Boolean = False
         Dim fsdFactor As Single

@@ -313,7 +313,6 @@ Partial Public Class ConfigurationForm
     End If
 
 
-    Dim IModuleSensorFullScale As Single = gZalrinexLayer.IModuleSensorRange
 
     ConfigIDValue.Text = gZalrinexLayer.IdentificationString.Trim(" "c)
 

@@ -976,7 +976,6 @@ Public Class Main
 #Region "Tree Options"
     Private Sub AddSectionToList(ByVal PortName As String, ByVal topCount As Integer, ByVal thread As BackgroundWorker)
         Dim dotPosition As Integer = 0
-        Dim Extra As String = String.Empty
         Dim indexNo As Integer = -1
         Dim SerialNumber As String = String.Empty
         Dim InstrumentType As String = String.Empty

@@ -16,7 +16,6 @@ Public Class ComboBox
     Private originalSelected As Integer = -1
     Private allowTextInput As Boolean = False
     Private disableColourChanges As Boolean = False
-    Private bClearingText As Boolean = False
 
     Public Sub New()
         InitializeComponent()
