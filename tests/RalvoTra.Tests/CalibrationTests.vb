@@ -125,6 +125,8 @@ Public Class CalibrationTests
             Click(page.FieldCalButton)
             Click(page.NextCalPrompt)
             Assert.Equal(DockStyle.Fill, page.CalWizard2.Dock)
+            ' The page's own read of the stored level (50) lands first, so it cannot overwrite the typed one.
+            Assert.True(PumpUntil(Function() page.CalibrationLevelValue.Value = 50, 10))
             page.CalibrationLevelValue.Value = 60
             ' A checked inhibit (2) lasts through the wizard's steps until Finish.
             page.InHibitState.Checked = True
