@@ -305,13 +305,8 @@ Public Class FaultStatusForm
     End Sub
 
     Private Sub bgwTimer1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
-        Try
-            ' Runs off the UI thread. Failures are passed on to the completion handler in
-            ' e.Error.
-            If Not gZalrinexLayer.ReadStatusBits(gPortName, gModbusAddress) Then Throw New IO.IOException(GetAPrompt("ScanCompleteFailCheck"))
-        Catch ex As Exception
-            Throw
-        End Try
+        ' Runs off the UI thread. Failures are passed on to the completion handler in e.Error.
+        If Not gZalrinexLayer.ReadStatusBits(gPortName, gModbusAddress) Then Throw New IO.IOException(GetAPrompt("ScanCompleteFailCheck"))
     End Sub
 
     Private Sub bgwTimer1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
