@@ -9,23 +9,21 @@ Partial Public Class CalibrationForm
         Dim statestring As String = String.Empty
         Try
             result = gZalrinexLayer.getInHibitState(gPortName, gModbusAddress)
+            ' States 0 and 4 are re-read every 100 ms until the detector reports another state,
+            ' so this call can block the UI thread.
+            Do While result = 0 OrElse result = 4
+                Thread.Sleep(100)
+                result = gZalrinexLayer.getInHibitState(gPortName, gModbusAddress)
+            Loop
 
             Select Case result
 
-                Case 0
-                    ' States 0 and 4 are re-read every 100 ms until the detector reports another
-                    ' state, so this call can block the UI thread.
-                    Thread.Sleep(100)
-                    statestring = CheckZalrinexAoutState(StateToCheckFor)
                 Case 1
                     statestring = "Aout OK State"
                 Case 2
                     statestring = "Aout State Inhibit"
                 Case 3
                     statestring = "Aout State Manual"
-                Case 4
-                    Thread.Sleep(100)
-                    statestring = CheckZalrinexAoutState(StateToCheckFor)
                 ' Any other code, or a failed read below, reports unknown instead of raising.
                 Case Else
                     statestring = "Unknown Aout State"
