@@ -571,14 +571,14 @@ Public Class Main
         Try
             For index = theValues.GetLowerBound(0) To theValues.GetUpperBound(0)
                 If theValues(index) = theValue Then
-                    Exit For
+                    Return True
                 End If
             Next
         Catch ex As Exception
             Return False
         End Try
 
-        Return True
+        Return False
     End Function
 
     ''' <summary>

@@ -265,6 +265,18 @@ Public Class MainTests
             Ctl(m, "StopOnFirst").Checked = False
             m.Close()
         End Try
+        ' A run that ended without closing kept its language but no window place.
+        Using common = Application.UserAppDataRegistry.OpenSubKey("ZALRINEX\Common", True)
+            For Each name In {"MainLeft", "MainTop", "MainWidth", "MainHeight", "MainState"}
+                common.DeleteValue(name)
+            Next
+        End Using
+        m = OpenMain()
+        Try
+            Assert.Equal(New Rectangle(10, 10, 1000, 650), m.Bounds)
+        Finally
+            m.Close()
+        End Try
     End Sub
 
 End Class
