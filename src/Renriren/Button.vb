@@ -162,6 +162,7 @@ Public Class Button
     End Property
 
     Private Sub Initialize()
+        InitializeComponent()
         Me.SetStyle(ControlStyles.UserPaint Or ControlStyles.ResizeRedraw Or ControlStyles.SupportsTransparentBackColor Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer, True)
         Me.Size = New Size(34, 34)
         Me.BackColor = Color.Transparent

@@ -27,13 +27,13 @@ Public Class GlowColorTable
 
     Public Overridable ReadOnly Property BackgroundLow() As System.Drawing.Color Implements IGlassColor.BackgroundLow
         Get
-            Return _BackgroundHigh
+            Return _BackgroundLow
         End Get
     End Property
 
     Public Overridable ReadOnly Property BackgroundHigh() As System.Drawing.Color Implements IGlassColor.BackgroundHigh
         Get
-            Return _BackgroundLow
+            Return _BackgroundHigh
         End Get
     End Property
 

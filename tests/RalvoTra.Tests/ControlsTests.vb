@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.IO
 Imports System.Reflection
 
@@ -42,6 +43,22 @@ Public Class ControlsTests
             combo.cmbBox.SelectedIndex = 1
             Assert.Equal({"menu Calibrate", "check True", "radio True", "combo German"}, raised)
             Assert.True(combo.IsChanged)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GlassButtonTakesATooltipAndShadesItsLowerHalfDarkerDownwards()
+        GetPromptsFromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources", "English.lng"))
+        Using form As New Form, button As New Renriren.Button With {.Style = Renriren.Button.StyleType.BlueDialogButton, .Width = 100}
+            button.InitPrompt("Calibrate", "PleaseNote")
+            form.Controls.Add(button)
+            form.Show()
+            Application.DoEvents()
+            Assert.Equal("Calibrate", button.Text)
+            Using image As New Bitmap(button.Width, button.Height)
+                button.DrawToBitmap(image, New Rectangle(Point.Empty, button.Size))
+                Assert.True(image.GetPixel(4, button.Height \ 2 + 1).R > image.GetPixel(4, button.Height - 3).R)
+            End Using
         End Using
     End Sub
 
