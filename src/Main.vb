@@ -1049,7 +1049,7 @@ Public Class Main
                 theModbusClass = Nothing
             Next
         Catch ex As Exception
-            ThreadProgress(ThreadErrorMessage, ex.InnerException.Message & vbCrLf, thread)
+            ThreadProgress(ThreadErrorMessage, ex.Message & vbCrLf, thread)
         End Try
     End Sub
 
@@ -1186,7 +1186,7 @@ Public Class Main
                 ThreadProgress(ThreadPromptMessage, "NoInstrumentsFound", thread)
             End If
         Catch ex As Exception
-            ThreadProgress(ThreadErrorMessage, ex.InnerException.Message & vbCrLf, thread)
+            ThreadProgress(ThreadErrorMessage, ex.Message & vbCrLf, thread)
             success = False
 
         Finally

@@ -6,7 +6,7 @@ Imports System.Text
 Imports RalvoTra.CommonFunctions
 
 Module StandIn
-    Const Usage = "mono Instrument.exe [--type IRmax|ZALRINEX] [--address 1] [--serial SI000001] [--link 0|/dev/ttyUSB0] [--gas 0] [--obscuration 0] [--loop 4] [--host-status 0] [--imodule-status1 0] [--imodule-status2 0]"
+    Const Usage = "mono Instrument.exe [--type IRmax|ZALRINEX] [--address 1] [--serial SI000001] [--version V1.05] [--link 0|/dev/ttyUSB0] [--gas 0] [--obscuration 0] [--loop 4] [--host-status 0] [--imodule-status1 0] [--imodule-status2 0]"
     Const O_RDWR = 2, O_NOCTTY = &H100
 
     Declare Function posix_openpt Lib "libc" (ByVal flags As Integer) As Integer
@@ -58,7 +58,7 @@ Module StandIn
         Ascii("Methane", 16).CopyTo(d, 6) : Ascii("%LEL", 16).CopyTo(d, 22)
         BitConverter.GetBytes(50.0F).CopyTo(d, 38) : BitConverter.GetBytes(0.0F).CopyTo(d, 42)
         Dim host As New ParamStore(address, New Dictionary(Of Integer, Byte()) From {
-            {1, Ascii(kind, 16)}, {2, Ascii("Renriren", 16)}, {3, Ascii("V1.05", 16)}, {4, Ascii(serial, 16)},
+            {1, Ascii(kind, 16)}, {2, Ascii("Renriren", 16)}, {3, Ascii(opt("version", "V1.05"), 16)}, {4, Ascii(serial, 16)},
             {1001, c}, {1002, d}, {1405, U16(210)}, {1501, Sng(50)}, {1502, U32(0)}, {1503, Ascii("", 16)},
             {1504, U32(0)}, {1505, Ascii("", 16)}, {1601, Sng(gas)}, {1602, Sng(CSng(Val(opt("obscuration", "0"))))},
             {1603, Sng(If(o.ContainsKey("--loop"), CSng(Val(o("--loop"))), If(irmax, 4 + 0.16F * gas, gas)))}, {1604, U16(0)},

@@ -248,6 +248,20 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub AnInstrumentWithAVersionThatIsNotANumberIsReportedAndTheScanEnds()
+        Using instrument As New StandIn("--version VB1.05")
+            Dim m = OpenMain()
+            Try
+                Assert.Null(Listed(Scan(m, False, False), instrument.Port))
+                Assert.Contains("""B1""", Log(m))
+                Assert.EndsWith(GetAPrompt("ScanCompleteFailCheck") & vbCrLf, Log(m))
+            Finally
+                m.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClosingKeepsScanOptionsAndWindowPlaceForTheNextStart()
         Dim m = OpenMain()
         Ctl(m, "PerformScan").Checked = True
