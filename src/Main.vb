@@ -1145,11 +1145,12 @@ Public Class Main
     ''' <summary>
     ''' Ports are scanned one at a time. This starts the worker at ThreadList(ThreadStartedCount) on
     ''' the port with the same index in SerialPortNames. ThreadComplete then starts the next one, so
-    ''' the two lists must stay in the same order.
+    ''' the two lists must stay in the same order. With no ports, the first worker gets no port name
+    ''' and reports that no instruments were found.
     ''' </summary>
     Private Sub RunNextDetectThread()
         Dim bw As BackgroundWorker = ThreadList(ThreadStartedCount)
-        Dim portname As String = My.Computer.Ports.SerialPortNames(ThreadStartedCount)
+        Dim portname As String = My.Computer.Ports.SerialPortNames.ElementAtOrDefault(ThreadStartedCount)
         ThreadStartedCount += 1
         Dim topcount As Integer = -1
         If gFullAddressScan = 1 Then
@@ -1289,9 +1290,9 @@ Public Class Main
             RunNextDetectThread()
         End If
         ThreadCompletedCount += 1
-        ' The scan counts as finished when the number of completed workers equals the number of
-        ' serial ports.
-        If ThreadCompletedCount = My.Computer.Ports.SerialPortNames.Count Then
+        ' The scan counts as finished when the number of completed workers reaches the number of
+        ' serial ports. With no ports, the one worker started ends it.
+        If ThreadCompletedCount >= My.Computer.Ports.SerialPortNames.Count Then
             Me.Refresh()
             pnlToolstrip.Enabled = True
             SetOpeningScreenEnabled(True)
