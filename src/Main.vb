@@ -1333,6 +1333,8 @@ Public Class Main
     End Function
 
     Private Sub ConfiguredPorts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConfiguredPorts.SelectedIndexChanged
+        ' This also runs when the selection is cleared, with nothing to read.
+        If ConfiguredPorts.SelectedItems.Count = 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         If gProductionUser Then
             valUser.Text = GetAPrompt("ProductionUser")

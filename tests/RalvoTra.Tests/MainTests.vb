@@ -181,19 +181,25 @@ Public Class MainTests
 
     <Fact>
     Public Sub SelectingAnInstrumentThatNoLongerAnswersShowsTheFailure()
-        Dim m = OpenMain()
-        Try
-            Dim item As ListViewItem
-            Using instrument As New StandIn("--address 4")
-                item = Listed(Scan(m, False, False), instrument.Port)
-            End Using
-            SelectItem(m, item)
-            Assert.EndsWith(GetAPrompt("ScanCompleteFailCheck") & vbCrLf, Log(m))
-            Assert.False(gInstrumentSelected)
-            Assert.Null(Page(m))
-        Finally
-            m.Close()
-        End Try
+        Using other As New StandIn("--address 5")
+            Dim m = OpenMain()
+            Try
+                Dim item As ListViewItem, list As ListView
+                Using instrument As New StandIn("--address 4")
+                    list = Scan(m, False, False)
+                    item = Listed(list, instrument.Port)
+                End Using
+                SelectItem(m, item)
+                Assert.EndsWith(GetAPrompt("ScanCompleteFailCheck") & vbCrLf, Log(m))
+                Assert.False(gInstrumentSelected)
+                Assert.Null(Page(m))
+                ' Picking the other instrument first clears the failed one's selection.
+                SelectItem(m, Listed(list, other.Port))
+                Assert.IsType(Of QuickInfo)(Page(m))
+            Finally
+                m.Close()
+            End Try
+        End Using
     End Sub
 
     <Fact>
